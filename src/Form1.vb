@@ -1,0 +1,265 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub OrangeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OrangeToolStripMenuItem.Click
+        ' CancelEnding runs before the heading is built and headingColor_H1 calls AddEnding
+        ' afterwards, so the two calls bracket every insertion.
+        CancelEnding()
+        color = "orange"
+        headingColor_H1()
+    End Sub
+    ''' <summary>
+    ''' Reads the shared color field, so callers set color before calling.
+    ''' </summary>
+    Sub headingColor_H1()
+        ' The counter goes up before use, so each heading gets a new number and its style selector
+        ' and span class share it.
+        unique += 1
+        ' A line break is added only when text already exists, so the first heading does not start
+        ' with an empty line.
+        If RichTextBox2.Text.Length > 0 Then
+            RichTextBox2.Text = RichTextBox2.Text & vbNewLine
+        End If
+        addstyle = "<style>" & vbNewLine & "h1 ." & unique.ToString & vbNewLine & "{" & vbNewLine & "color:" & color & ";" & vbNewLine & "}" & vbNewLine & "</style>"
+        RichTextBox2.Text = RichTextBox2.Text & addstyle & vbNewLine & "<h1><span class=" & Char1 & unique.ToString & Char1 & ">Edit in Code!</span></h1>"
+        AddEnding()
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The head is left open here and closed by endhead, so style blocks can later be inserted
+        ' before "</head>".
+        starthtml = "<html>" & vbNewLine & "<head>" & vbNewLine & "<title></title>" & vbNewLine & "<meta name=" & Char1 & "description" & Char1 & " content=" & Char1 & Char1 & ">" & vbNewLine & "<meta name=" & Char1 & "keywords" & Char1 & " content=" & Char1 & Char1 & ">" & vbNewLine & "<meta name=" & Char1 & "author" & Char1 & " content=" & Char1 & Char1 & ">" & vbNewLine & "<meta charset=" & Char1 & Char1 & ">" & vbNewLine
+        endhead = "</head>"
+        endhtml = vbNewLine & "</body></html>"
+        endhtml = "<body>" & vbNewLine & "</body>" & vbNewLine & "</html>"
+        ' The head goes in RichTextBox1 and the body in RichTextBox2; every preview joins them in
+        ' that order.
+        RichTextBox1.Text = starthtml & endhead
+        RichTextBox2.Text = RichTextBox2.Text & endhtml
+
+        TabControl1.SelectedIndex = 1
+        UndoToolStripMenuItem.Enabled = False
+        RedoHeadCodeToolStripMenuItem.Enabled = False
+        UndoBodyCodeToolStripMenuItem.Enabled = False
+        RedoBodyCodeToolStripMenuItem.Enabled = False
+
+
+        ToolStripStatusLabel3.Text = RichTextBox1.Lines.Length + RichTextBox2.Lines.Length
+        ToolStripStatusLabel5.Text = RichTextBox1.Text.Length + RichTextBox2.Text.Length
+
+        ' Keeps script errors in previewed pages from raising dialogs.
+        WebBrowser1.ScriptErrorsSuppressed = True
+
+    End Sub
+
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs)
+        Dim text As String = RichTextBox1.Text & RichTextBox2.Text
+        WebBrowser1.DocumentText = text
+
+    End Sub
+
+
+    Private Sub RichTextBox1_KeyUp(sender As Object, e As KeyEventArgs) Handles RichTextBox1.KeyUp
+
+        ' Clears any earlier highlight by painting the whole text white before the caret is
+        ' restored.
+        If HighToolStripMenuItem.Checked = True Then
+            Dim SelectionPos As Integer = RichTextBox1.SelectionStart
+            Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
+            RichTextBox1.SelectionStart = 0
+            RichTextBox1.SelectionLength = RichTextBox1.Text.Length
+            RichTextBox1.SelectionBackColor = Color.White
+
+
+            ' Selecting from 0 to the old caret and writing SelectedText back over itself leaves
+            ' the text unchanged and the caret back at SelectionPos after the white repaint.
+            RichTextBox1.SelectionLength = SelectionPos
+            RichTextBox1.SelectedText = RichTextBox1.SelectedText
+        End If
+
+
+    End Sub
+
+    Private Sub RichTextBox1_MouseClick(sender As Object, e As MouseEventArgs) Handles RichTextBox1.MouseClick
+        ' Typing after a click starts in black again.
+        RichTextBox1.SelectionColor = Color.Black
+        'this is code to highlight the current line.
+        If HighToolStripMenuItem.Checked = True Then
+            Dim SelectionPos As Integer = RichTextBox1.SelectionStart
+            Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
+            RichTextBox1.SelectionStart = 0
+            RichTextBox1.SelectionLength = RichTextBox1.Text.Length
+            RichTextBox1.SelectionBackColor = Color.White
+
+            RichTextBox1.SelectionLength = SelectionPos
+            RichTextBox1.SelectedText = RichTextBox1.SelectedText
+        End If
+
+
+    End Sub
+    Private Sub RichTextBox1_TextChanged(sender As Object, e As EventArgs) Handles RichTextBox1.TextChanged
+        Dim indexlength As Integer
+        ' The menu items follow CanUndo and CanRedo after every change.
+        If RichTextBox1.CanUndo = True Then UndoToolStripMenuItem.Enabled = True Else UndoToolStripMenuItem.Enabled = False
+        If RichTextBox1.CanRedo = True Then RedoHeadCodeToolStripMenuItem.Enabled = True Else RedoHeadCodeToolStripMenuItem.Enabled = False
+        Dim changed As Integer = RichTextBox1.Text.Length
+
+        ' Typing colour is reset only when the length differs from lenghtrich1.
+        If changed <> lenghtrich1 Then
+            RichTextBox1.SelectionColor = Color.Black
+        End If
+
+
+        ToolStripStatusLabel3.Text = RichTextBox1.Lines.Length + RichTextBox2.Lines.Length
+        ToolStripStatusLabel5.Text = RichTextBox1.Text.Length + RichTextBox2.Text.Length
+
+
+        'this is code to highlight the current line.
+        If HighToolStripMenuItem.Checked = True Then
+            Dim SelectionPos As Integer = RichTextBox1.SelectionStart
+            Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
+            RichTextBox1.SelectionStart = 0
+            RichTextBox1.SelectionLength = RichTextBox1.Text.Length
+            RichTextBox1.SelectionBackColor = Color.White
+
+            RichTextBox1.SelectionLength = SelectionPos
+            RichTextBox1.SelectedText = RichTextBox1.SelectedText
+
+
+            ' column holds the line index from GetLineFromCharIndex, so it indexes Lines directly.
+            Dim currentline As String = RichTextBox1.Lines(column)
+            For i As Integer = 0 To currentline.Length - 1
+                Dim get_char As String = currentline.Chars(i)
+                indexlength += 1
+                ' GetFirstCharIndexOfCurrentLine depends on the current selection, which is reset
+                ' to SelectionPos at the end of each pass, so every pass starts from the same
+                ' line.
+                RichTextBox1.SelectionStart = RichTextBox1.GetFirstCharIndexOfCurrentLine
+                ' The selection grows by one character per pass until it covers the whole line,
+                ' e.g. a 5-character line is painted in 5 passes of length 1 to 5.
+                RichTextBox1.SelectionLength = indexlength
+                RichTextBox1.SelectionBackColor = Color.LightGray
+                RichTextBox1.SelectedText = RichTextBox1.SelectedText
+                ' A zero-length selection at the old position puts the caret back after each
+                ' repaint.
+                RichTextBox1.SelectionStart = SelectionPos
+                RichTextBox1.SelectionLength = 0
+            Next
+        End If
+    End Sub
+
+    Private Sub BlueToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BlueToolStripMenuItem.Click
+        CancelEnding()
+        color = "blue"
+        headingColor_H1()
+    End Sub
+
+    Private Sub RedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RedToolStripMenuItem.Click
+        CancelEnding()
+        color = "red"
+        headingColor_H1()
+
+    End Sub
+
+    Private Sub BlackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BlackToolStripMenuItem.Click
+        CancelEnding()
+        color = "black"
+        headingColor_H1()
+    End Sub
+
+    Private Sub YellowToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YellowToolStripMenuItem.Click
+        CancelEnding()
+        color = "yellow"
+        headingColor_H1()
+    End Sub
+
+    Private Sub PurpleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurpleToolStripMenuItem.Click
+        CancelEnding()
+        color = "purple"
+        headingColor_H1()
+    End Sub
+
+    Private Sub RedToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles RedToolStripMenuItem1.Click
+        If RichTextBox1.Text.Contains("</head>") = True Then
+            ' TrimEnd works on a character set, not the exact tag: it strips any trailing run of
+            ' <, /, h, e, a, d and >.
+            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+        End If
+        color = "red"
+        bodyBgColor()
+    End Sub
+    ''' <summary>
+    ''' The caller must already have removed the closing head tag, because this appends a style
+    ''' block and then writes "&lt;/head&gt;" again.
+    ''' </summary>
+    Sub bodyBgColor()
+        bodyBgColorcode = "<style>" & vbNewLine & "body" & vbNewLine & "{" & vbNewLine & "background-color:" & color & ";" & vbNewLine & "}" & vbNewLine & "</style>"
+        RichTextBox1.Text = RichTextBox1.Text & bodyBgColorcode
+        RichTextBox1.Text = RichTextBox1.Text & vbNewLine & "</head>"
+
+        ' RichTextBox.Text stores line breaks as a single character, so the vbNewLine plus
+        ' "</head>" appended just above take 8 characters, and Length - 8 puts the caret right
+        ' after the new style block.
+        RichTextBox1.SelectionStart = RichTextBox1.Text.Length - 8
+        RichTextBox1.ScrollToCaret()
+        RichTextBox1.Focus()
+
+        ' The tab text has a trailing space and must match it exactly, or the preview is not
+        ' refreshed.
+        If TabControl1.SelectedTab.Text = "Live Preview " Then
+            Dim text As String = RichTextBox1.Text & RichTextBox2.Text
+            WebBrowser1.DocumentText = text
+        End If
+    End Sub
+
+    Private Sub BToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BToolStripMenuItem.Click
+        If RichTextBox1.Text.Contains("</head>") = True Then
+            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+        End If
+        color = "blue"
+        bodyBgColor()
+    End Sub
+
+    Private Sub YellowToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles YellowToolStripMenuItem1.Click
+        If RichTextBox1.Text.Contains("</head>") = True Then
+            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+        End If
+        color = "yellow"
+        bodyBgColor()
+    End Sub
+
+    Private Sub OrangeToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles OrangeToolStripMenuItem1.Click
+        If RichTextBox1.Text.Contains("</head>") = True Then
+            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+        End If
+        color = "orange"
+        bodyBgColor()
+    End Sub
+
+    Private Sub BlackToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles BlackToolStripMenuItem1.Click
+        If RichTextBox1.Text.Contains("</head>") = True Then
+            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+        End If
+        color = "black"
+        bodyBgColor()
+    End Sub
+
+    Private Sub PurpleToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PurpleToolStripMenuItem1.Click
+        If RichTextBox1.Text.Contains("</head>") = True Then
+            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+        End If
+        color = "purple"
+        bodyBgColor()
+    End Sub
+
+    Private Sub RedToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles RedToolStripMenuItem2.Click
+        If RichTextBox1.Text.Contains("</head>") = True Then
+            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+        End If
+        color = "orange"
+        Paragraphcolor()
+
+    End Sub
+
+End Class
