@@ -431,6 +431,9 @@ Partial Public Class Form1
         ' Find selects each match, and SelectionColor then colours that selection. The search is
         ' case-sensitive.
         Dim indx As Integer = RichTextBox1.Find(Find_Text.TextBox1.Text, RichTextBoxFinds.MatchCase)
+        ' Mono's Find returns the index of the match without selecting it, so the match is
+        ' selected here for SelectionColor and SelectedText to act on.
+        If indx >= 0 Then RichTextBox1.Select(indx, Find_Text.TextBox1.Text.Length)
         ' The first match in the head pane is always red. Later matches use the colour picked in
         ' Find_Text (indexes 0–3). Any other index leaves their colour unchanged.
         RichTextBox1.SelectionColor = System.Drawing.Color.Red
@@ -438,6 +441,7 @@ Partial Public Class Form1
             ' The search resumes one character past the start of the last match, so overlapping
             ' matches are found too.
             indx = RichTextBox1.Find(Find_Text.TextBox1.Text, indx + 1, RichTextBoxFinds.MatchCase)
+            If indx >= 0 Then RichTextBox1.Select(indx, Find_Text.TextBox1.Text.Length)
             If Find_Text.ComboBox1.SelectedIndex = 0 Then
                 RichTextBox1.SelectionColor = System.Drawing.Color.Red
             ElseIf Find_Text.ComboBox1.SelectedIndex = 1 Then
@@ -452,10 +456,12 @@ Partial Public Class Form1
         lenghtrich2 = RichTextBox2.Text.Length
         RichTextBox2.Focus()
         Dim indx2 As Integer = RichTextBox2.Find(Find_Text.TextBox1.Text, RichTextBoxFinds.MatchCase)
+        If indx2 >= 0 Then RichTextBox2.Select(indx2, Find_Text.TextBox1.Text.Length)
         ' Body-pane matches are always red, whatever colour was chosen.
         RichTextBox2.SelectionColor = System.Drawing.Color.Red
         While indx2 >= 0
             indx2 = RichTextBox2.Find(Find_Text.TextBox1.Text, indx2 + 1, RichTextBoxFinds.MatchCase)
+            If indx2 >= 0 Then RichTextBox2.Select(indx2, Find_Text.TextBox1.Text.Length)
             RichTextBox2.SelectionColor = System.Drawing.Color.Red
         End While
 
@@ -471,12 +477,14 @@ Partial Public Class Form1
         If RichTextBox1.Text.Contains(Replace1.TextBox1.Text) Then
             RichTextBox1.Focus()
             indx = RichTextBox1.Find(Replace1.TextBox1.Text, RichTextBoxFinds.MatchCase)
+            If indx >= 0 Then RichTextBox1.Select(indx, Replace1.TextBox1.Text.Length)
             ' Find left the match selected, so assigning SelectedText replaces exactly that match.
             RichTextBox1.SelectedText = Replace1.TextBox2.Text
             While indx >= 0
                 ' indx + 1 counts in the text after the replacement, one character past where the
                 ' last match started.
                 indx = RichTextBox1.Find(Replace1.TextBox1.Text, indx + 1, RichTextBoxFinds.MatchCase)
+                If indx >= 0 Then RichTextBox1.Select(indx, Replace1.TextBox1.Text.Length)
                 If indx <= 0 Then
                     RichTextBox1.SelectedText = ""
                 Else
@@ -488,9 +496,11 @@ Partial Public Class Form1
         If RichTextBox2.Text.Contains(Replace1.TextBox1.Text) Then
             RichTextBox2.Focus()
             indx2 = RichTextBox2.Find(Replace1.TextBox1.Text, RichTextBoxFinds.MatchCase)
+            If indx2 >= 0 Then RichTextBox2.Select(indx2, Replace1.TextBox1.Text.Length)
             RichTextBox2.SelectedText = Replace1.TextBox2.Text
             While indx2 >= 0
                 indx2 = RichTextBox2.Find(Replace1.TextBox1.Text, indx2 + 1, RichTextBoxFinds.MatchCase)
+                If indx2 >= 0 Then RichTextBox2.Select(indx2, Replace1.TextBox1.Text.Length)
                 If indx2 <= 0 Then
                     RichTextBox2.SelectedText = ""
                 Else

@@ -69,7 +69,7 @@ Partial Public Class Form1
             Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
             RichTextBox1.SelectionStart = 0
             RichTextBox1.SelectionLength = RichTextBox1.Text.Length
-            RichTextBox1.SelectionBackColor = Color.White
+            RichTextBox1.SelectionBackColor = System.Drawing.Color.White
 
 
             ' Selecting from 0 to the old caret and writing SelectedText back over itself leaves
@@ -83,14 +83,14 @@ Partial Public Class Form1
 
     Private Sub RichTextBox1_MouseClick(sender As Object, e As MouseEventArgs) Handles RichTextBox1.MouseClick
         ' Typing after a click starts in black again.
-        RichTextBox1.SelectionColor = Color.Black
+        RichTextBox1.SelectionColor = System.Drawing.Color.Black
         'this is code to highlight the current line.
         If HighToolStripMenuItem.Checked = True Then
             Dim SelectionPos As Integer = RichTextBox1.SelectionStart
             Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
             RichTextBox1.SelectionStart = 0
             RichTextBox1.SelectionLength = RichTextBox1.Text.Length
-            RichTextBox1.SelectionBackColor = Color.White
+            RichTextBox1.SelectionBackColor = System.Drawing.Color.White
 
             RichTextBox1.SelectionLength = SelectionPos
             RichTextBox1.SelectedText = RichTextBox1.SelectedText
@@ -107,7 +107,7 @@ Partial Public Class Form1
 
         ' Typing colour is reset only when the length differs from lenghtrich1.
         If changed <> lenghtrich1 Then
-            RichTextBox1.SelectionColor = Color.Black
+            RichTextBox1.SelectionColor = System.Drawing.Color.Black
         End If
 
 
@@ -121,7 +121,7 @@ Partial Public Class Form1
             Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
             RichTextBox1.SelectionStart = 0
             RichTextBox1.SelectionLength = RichTextBox1.Text.Length
-            RichTextBox1.SelectionBackColor = Color.White
+            RichTextBox1.SelectionBackColor = System.Drawing.Color.White
 
             RichTextBox1.SelectionLength = SelectionPos
             RichTextBox1.SelectedText = RichTextBox1.SelectedText
@@ -139,7 +139,7 @@ Partial Public Class Form1
                 ' The selection grows by one character per pass until it covers the whole line,
                 ' e.g. a 5-character line is painted in 5 passes of length 1 to 5.
                 RichTextBox1.SelectionLength = indexlength
-                RichTextBox1.SelectionBackColor = Color.LightGray
+                RichTextBox1.SelectionBackColor = System.Drawing.Color.LightGray
                 RichTextBox1.SelectedText = RichTextBox1.SelectedText
                 ' A zero-length selection at the old position puts the caret back after each
                 ' repaint.

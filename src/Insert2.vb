@@ -1,0 +1,20 @@
+Public Class Insert2
+
+#Region "Insert Font"
+    Dim char1 As String = """"
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        My.Forms.Form1.CancelEnding()
+        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<font face=" & char1 & TextBox2.Text & char1 & " color=" & char1 & ComboBox1.SelectedItem.ToString & char1 & " size=" & char1 & TextBox3.Text & char1 & ">" & TextBox1.Text & "</font>"
+        My.Forms.Form1.AddEnding()
+        Me.Close()
+    End Sub
+
+    Private Sub Insert2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TextBox1.Text = ""
+        TextBox2.Text = ""
+        TextBox3.Text = ""
+        ComboBox1.SelectedIndex = 0
+    End Sub
+#End Region
+
+End Class
