@@ -31,7 +31,7 @@ Partial Public Class Form1
     Private Sub RedToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles RedToolStripMenuItem3.Click
         If RichTextBox1.Text.Contains("</head>") Then
             Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(l.ToCharArray)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "orange"
         Paragraphbackcolor()
@@ -53,7 +53,7 @@ Partial Public Class Form1
     Private Sub BlueToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles BlueToolStripMenuItem2.Click
         If RichTextBox1.Text.Contains("</head>") Then
             Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(l.ToCharArray)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "blue"
         Paragraphbackcolor()
@@ -62,7 +62,7 @@ Partial Public Class Form1
     Private Sub YellowToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles YellowToolStripMenuItem3.Click
         If RichTextBox1.Text.Contains("</head>") Then
             Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(l.ToCharArray)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "red"
         Paragraphbackcolor()
@@ -70,7 +70,7 @@ Partial Public Class Form1
     Private Sub RedToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles RedToolStripMenuItem4.Click
         If RichTextBox1.Text.Contains("</head>") Then
             Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(l.ToCharArray)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "orange"
         Paragraphcolor1()
@@ -92,7 +92,7 @@ Partial Public Class Form1
     Private Sub BlueToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles BlueToolStripMenuItem3.Click
         If RichTextBox1.Text.Contains("</head>") Then
             Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(l.ToCharArray)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "blue"
         Paragraphcolor1()
@@ -102,7 +102,7 @@ Partial Public Class Form1
     Private Sub YellowToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles YellowToolStripMenuItem4.Click
         If RichTextBox1.Text.Contains("</head>") Then
             Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(l.ToCharArray)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "red"
         Paragraphcolor1()
@@ -393,6 +393,12 @@ Partial Public Class Form1
 
         End If
     End Sub
+    Private Sub RefreshToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles RefreshToolStripMenuItem1.Click
+        ' The Live Preview tab is shown, with the page as the panes hold it now.
+        TabControl1.SelectedIndex = 0
+        WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
+    End Sub
+
     Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs)
         Dim answer As DialogResult
         answer = MessageBox.Show("Do you want to clear the html code?", "Clearing", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
@@ -416,7 +422,7 @@ Partial Public Class Form1
     Private Sub BlueToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles BlueToolStripMenuItem1.Click
         If RichTextBox1.Text.Contains("</head>") Then
             Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(l.ToCharArray)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "blue"
         Paragraphcolor()
@@ -483,7 +489,10 @@ Partial Public Class Form1
         ' The status bar shows combined line and character counts for head and body code together.
         ToolStripStatusLabel3.Text = CStr(RichTextBox1.Lines.Length + RichTextBox2.Lines.Length)
         ToolStripStatusLabel5.Text = CStr(RichTextBox1.Text.Length + RichTextBox2.Text.Length)
-        If HighToolStripMenuItem.Checked Then
+        ' Under Mono, writing SelectedText back over itself raises TextChanged again, so the
+        ' repaint does not start again from inside itself.
+        If HighToolStripMenuItem.Checked And Not highlighting Then
+            highlighting = True
             cursorPos = RichTextBox2.SelectionStart
             lineIndex = RichTextBox2.GetLineFromCharIndex(cursorPos)
             RichTextBox2.SelectionStart = 0
@@ -512,6 +521,7 @@ Partial Public Class Form1
                     RichTextBox2.SelectionLength = 0
                 Next
             End If
+            highlighting = False
         End If
     End Sub
 

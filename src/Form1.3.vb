@@ -201,7 +201,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
+    Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click, ToolStripButton7.Click
 
         Try
             ' Both panes are checked. If both have a selection, both are removed and the clipboard
@@ -220,7 +220,7 @@ Partial Public Class Form1
         End Try
 
     End Sub
-    Private Sub CopyInHeadCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyInHeadCodeToolStripMenuItem.Click
+    Private Sub CopyInHeadCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyInHeadCodeToolStripMenuItem.Click, ToolStripButton8.Click
 
         Try
 
@@ -236,7 +236,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click, ToolStripButton9.Click
         Dim iData As IDataObject = Clipboard.GetDataObject
         Try
             If iData.GetDataPresent(DataFormats.Text) Then
@@ -426,43 +426,36 @@ Partial Public Class Form1
     End Sub
 
     Sub find()
+        ' Every match in both panes takes the colour picked in Find_Text (indexes 0–3).
+        Dim findColor As System.Drawing.Color = System.Drawing.Color.Red
+        If Find_Text.ComboBox1.SelectedIndex = 1 Then
+            findColor = System.Drawing.Color.Blue
+        ElseIf Find_Text.ComboBox1.SelectedIndex = 2 Then
+            findColor = System.Drawing.Color.Green
+        ElseIf Find_Text.ComboBox1.SelectedIndex = 3 Then
+            findColor = System.Drawing.Color.Orange
+        End If
         lenghtrich1 = RichTextBox1.Text.Length
         RichTextBox1.Focus()
-        ' Find selects each match, and SelectionColor then colours that selection. The search is
+        ' Each match is selected and SelectionColor then colours that selection. The search is
         ' case-sensitive.
         Dim indx As Integer = RichTextBox1.Find(Find_Text.TextBox1.Text, RichTextBoxFinds.MatchCase)
-        ' Mono's Find returns the index of the match without selecting it, so the match is
-        ' selected here for SelectionColor and SelectedText to act on.
-        If indx >= 0 Then RichTextBox1.Select(indx, Find_Text.TextBox1.Text.Length)
-        ' The first match in the head pane is always red. Later matches use the colour picked in
-        ' Find_Text (indexes 0–3). Any other index leaves their colour unchanged.
-        RichTextBox1.SelectionColor = System.Drawing.Color.Red
         While indx >= 0
+            ' Mono's Find returns the index of the match without selecting it, so the match is
+            ' selected here for SelectionColor to act on.
+            RichTextBox1.Select(indx, Find_Text.TextBox1.Text.Length)
+            RichTextBox1.SelectionColor = findColor
             ' The search resumes one character past the start of the last match, so overlapping
             ' matches are found too.
             indx = RichTextBox1.Find(Find_Text.TextBox1.Text, indx + 1, RichTextBoxFinds.MatchCase)
-            If indx >= 0 Then RichTextBox1.Select(indx, Find_Text.TextBox1.Text.Length)
-            If Find_Text.ComboBox1.SelectedIndex = 0 Then
-                RichTextBox1.SelectionColor = System.Drawing.Color.Red
-            ElseIf Find_Text.ComboBox1.SelectedIndex = 1 Then
-                RichTextBox1.SelectionColor = System.Drawing.Color.Blue
-            ElseIf Find_Text.ComboBox1.SelectedIndex = 2 Then
-                RichTextBox1.SelectionColor = System.Drawing.Color.Green
-            ElseIf Find_Text.ComboBox1.SelectedIndex = 3 Then
-                RichTextBox1.SelectionColor = System.Drawing.Color.Orange
-            End If
-
         End While
         lenghtrich2 = RichTextBox2.Text.Length
         RichTextBox2.Focus()
         Dim indx2 As Integer = RichTextBox2.Find(Find_Text.TextBox1.Text, RichTextBoxFinds.MatchCase)
-        If indx2 >= 0 Then RichTextBox2.Select(indx2, Find_Text.TextBox1.Text.Length)
-        ' Body-pane matches are always red, whatever colour was chosen.
-        RichTextBox2.SelectionColor = System.Drawing.Color.Red
         While indx2 >= 0
+            RichTextBox2.Select(indx2, Find_Text.TextBox1.Text.Length)
+            RichTextBox2.SelectionColor = findColor
             indx2 = RichTextBox2.Find(Find_Text.TextBox1.Text, indx2 + 1, RichTextBoxFinds.MatchCase)
-            If indx2 >= 0 Then RichTextBox2.Select(indx2, Find_Text.TextBox1.Text.Length)
-            RichTextBox2.SelectionColor = System.Drawing.Color.Red
         End While
 
     End Sub
@@ -481,9 +474,9 @@ Partial Public Class Form1
             ' Find left the match selected, so assigning SelectedText replaces exactly that match.
             RichTextBox1.SelectedText = Replace1.TextBox2.Text
             While indx >= 0
-                ' indx + 1 counts in the text after the replacement, one character past where the
-                ' last match started.
-                indx = RichTextBox1.Find(Replace1.TextBox1.Text, indx + 1, RichTextBoxFinds.MatchCase)
+                ' The search goes on right after the text just put in, so a replacement that holds
+                ' the searched text is not searched again.
+                indx = RichTextBox1.Find(Replace1.TextBox1.Text, indx + Replace1.TextBox2.Text.Length, RichTextBoxFinds.MatchCase)
                 If indx >= 0 Then RichTextBox1.Select(indx, Replace1.TextBox1.Text.Length)
                 If indx <= 0 Then
                     RichTextBox1.SelectedText = ""
@@ -499,7 +492,7 @@ Partial Public Class Form1
             If indx2 >= 0 Then RichTextBox2.Select(indx2, Replace1.TextBox1.Text.Length)
             RichTextBox2.SelectedText = Replace1.TextBox2.Text
             While indx2 >= 0
-                indx2 = RichTextBox2.Find(Replace1.TextBox1.Text, indx2 + 1, RichTextBoxFinds.MatchCase)
+                indx2 = RichTextBox2.Find(Replace1.TextBox1.Text, indx2 + Replace1.TextBox2.Text.Length, RichTextBoxFinds.MatchCase)
                 If indx2 >= 0 Then RichTextBox2.Select(indx2, Replace1.TextBox1.Text.Length)
                 If indx2 <= 0 Then
                     RichTextBox2.SelectedText = ""
@@ -524,7 +517,7 @@ Partial Public Class Form1
     Private Sub ToolStripButton6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripButton6.MouseDown
     End Sub
 
-    Private Sub SelectHeadCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectHeadCodeToolStripMenuItem.Click
+    Private Sub SelectHeadCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectHeadCodeToolStripMenuItem.Click, SelectHeadCodeToolStripMenuItem1.Click
 
         RichTextBox1.Focus()
         RichTextBox1.SelectionStart = 0
@@ -532,7 +525,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SelectBodyCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectBodyCodeToolStripMenuItem.Click
+    Private Sub SelectBodyCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectBodyCodeToolStripMenuItem.Click, SelectBodyCodeToolStripMenuItem1.Click
 
         RichTextBox2.Focus()
         RichTextBox2.SelectionStart = 0
@@ -544,6 +537,13 @@ Partial Public Class Form1
         If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             RichTextBox1.BackColor = ColorDialog1.Color
             RichTextBox2.BackColor = ColorDialog1.Color
+        End If
+    End Sub
+
+    Private Sub TextColorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextColorToolStripMenuItem1.Click
+        If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            RichTextBox1.ForeColor = ColorDialog1.Color
+            RichTextBox2.ForeColor = ColorDialog1.Color
         End If
     End Sub
 
@@ -587,7 +587,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click, ToolStripButton10.Click
         Help.ShowDialog()
     End Sub
 
@@ -597,6 +597,10 @@ Partial Public Class Form1
 
     Private Sub HTMLTutorialToolStripMenuItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTMLTutorialToolStripMenuItemToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://www.w3schools.com/html/default.asp")
+    End Sub
+
+    Private Sub JavaScriptTutorialToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JavaScriptTutorialToolStripMenuItem1.Click
+        System.Diagnostics.Process.Start("http://www.w3schools.com/js/default.asp")
     End Sub
 
     Private Sub CSSBeginnerTutorialToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSSBeginnerTutorialToolStripMenuItem1.Click
@@ -630,16 +634,12 @@ Partial Public Class Form1
 
     Private Sub BlackToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlackToolStripMenuItem3.Click
 
-        ' The Contains test looks anywhere in the head pane, but TrimEnd only touches the end of
-        ' the text.
         If RichTextBox1.Text.Contains("</head>") Then
 
             Dim LookFor As String = "</head>"
 
-            ' TrimEnd removes any trailing run of these seven characters, not the exact tag. So
-            ' letters from that set just before the tag are removed too. Example: "ahead</head>"
-            ' becomes empty.
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            ' Only the last closing head tag goes; Paragraphcolor1 writes it again after the style.
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 
@@ -657,7 +657,7 @@ Partial Public Class Form1
 
             Dim LookFor As String = "</head>"
 
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 
@@ -672,7 +672,7 @@ Partial Public Class Form1
 
             Dim LookFor As String = "</head>"
 
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 
@@ -687,7 +687,7 @@ Partial Public Class Form1
 
             Dim LookFor As String = "</head>"
 
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 
@@ -702,7 +702,7 @@ Partial Public Class Form1
 
             Dim LookFor As String = "</head>"
 
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 
@@ -717,7 +717,7 @@ Partial Public Class Form1
 
             Dim LookFor As String = "</head>"
 
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 
@@ -732,7 +732,7 @@ Partial Public Class Form1
 
             Dim LookFor As String = "</head>"
 
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 
@@ -747,7 +747,7 @@ Partial Public Class Form1
 
             Dim LookFor As String = "</head>"
 
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 

@@ -253,4 +253,5 @@ Partial Class Form1
     Private g As String
     Private lenghtrich1 As Integer
     Private lenghtrich2 As Integer
+    Private highlighting As Boolean
 End Class

@@ -9,9 +9,10 @@ Partial Public Class Form1
         headingColor_H1()
     End Sub
     ''' <summary>
-    ''' Reads the shared color field, so callers set color before calling.
+    ''' Reads the shared color field, so callers set color before calling. level is the heading's
+    ''' tag, h1 to h6.
     ''' </summary>
-    Sub headingColor_H1()
+    Sub headingColor_H1(Optional ByVal level As String = "h1")
         ' The counter goes up before use, so each heading gets a new number and its style selector
         ' and span class share it.
         unique += 1
@@ -20,8 +21,8 @@ Partial Public Class Form1
         If RichTextBox2.Text.Length > 0 Then
             RichTextBox2.Text = RichTextBox2.Text & vbNewLine
         End If
-        addstyle = "<style>" & vbNewLine & "h1 ." & unique.ToString & vbNewLine & "{" & vbNewLine & "color:" & color & ";" & vbNewLine & "}" & vbNewLine & "</style>"
-        RichTextBox2.Text = RichTextBox2.Text & addstyle & vbNewLine & "<h1><span class=" & Char1 & unique.ToString & Char1 & ">Edit in Code!</span></h1>"
+        addstyle = "<style>" & vbNewLine & level & " ." & unique.ToString & vbNewLine & "{" & vbNewLine & "color:" & color & ";" & vbNewLine & "}" & vbNewLine & "</style>"
+        RichTextBox2.Text = RichTextBox2.Text & addstyle & vbNewLine & "<" & level & "><span class=" & Char1 & unique.ToString & Char1 & ">Edit in Code!</span></" & level & ">"
         AddEnding()
     End Sub
 
@@ -115,8 +116,10 @@ Partial Public Class Form1
         ToolStripStatusLabel5.Text = RichTextBox1.Text.Length + RichTextBox2.Text.Length
 
 
-        'this is code to highlight the current line.
-        If HighToolStripMenuItem.Checked = True Then
+        'this is code to highlight the current line. Under Mono, writing SelectedText back over
+        'itself raises TextChanged again, so the repaint does not start again from inside itself.
+        If HighToolStripMenuItem.Checked = True And Not highlighting Then
+            highlighting = True
             Dim SelectionPos As Integer = RichTextBox1.SelectionStart
             Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
             RichTextBox1.SelectionStart = 0
@@ -127,8 +130,10 @@ Partial Public Class Form1
             RichTextBox1.SelectedText = RichTextBox1.SelectedText
 
 
-            ' column holds the line index from GetLineFromCharIndex, so it indexes Lines directly.
-            Dim currentline As String = RichTextBox1.Lines(column)
+            ' column holds the line index from GetLineFromCharIndex, so it indexes Lines directly. An
+            ' empty box has no lines.
+            Dim currentline As String = ""
+            If column < RichTextBox1.Lines.Length Then currentline = RichTextBox1.Lines(column)
             For i As Integer = 0 To currentline.Length - 1
                 Dim get_char As String = currentline.Chars(i)
                 indexlength += 1
@@ -146,6 +151,7 @@ Partial Public Class Form1
                 RichTextBox1.SelectionStart = SelectionPos
                 RichTextBox1.SelectionLength = 0
             Next
+            highlighting = False
         End If
     End Sub
 
@@ -180,11 +186,36 @@ Partial Public Class Form1
         headingColor_H1()
     End Sub
 
+    ''' <summary>
+    ''' The other colours of Heading > H1 to H6: the clicked item's text is the colour and its
+    ''' parent's text the heading level.
+    ''' </summary>
+    Private Sub HeadingColorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles _
+        WhiteToolStripMenuItem4.Click, PinkToolStripMenuItem4.Click, GreenToolStripMenuItem4.Click, SilverToolStripMenuItem4.Click, _
+        GrayToolStripMenuItem4.Click, OrangeToolStripMenuItem2.Click, BlueToolStripMenuItem4.Click, RedToolStripMenuItem5.Click, _
+        BlackToolStripMenuItem5.Click, YellowToolStripMenuItem8.Click, PurpleToolStripMenuItem5.Click, WhiteToolStripMenuItem5.Click, _
+        PinkToolStripMenuItem5.Click, GreenToolStripMenuItem5.Click, SilverToolStripMenuItem5.Click, GrayToolStripMenuItem5.Click, _
+        OrangeToolStripMenuItem3.Click, BlueToolStripMenuItem5.Click, RedToolStripMenuItem6.Click, BlackToolStripMenuItem6.Click, _
+        YellowToolStripMenuItem9.Click, PurpleToolStripMenuItem6.Click, WhiteToolStripMenuItem6.Click, PinkToolStripMenuItem6.Click, _
+        GreenToolStripMenuItem6.Click, SilverToolStripMenuItem6.Click, GrayToolStripMenuItem6.Click, OrangeToolStripMenuItem4.Click, _
+        BlueToolStripMenuItem6.Click, RedToolStripMenuItem7.Click, BlackToolStripMenuItem7.Click, YellowToolStripMenuItem10.Click, _
+        PurpleToolStripMenuItem7.Click, WhiteToolStripMenuItem7.Click, PinkToolStripMenuItem7.Click, GreenToolStripMenuItem7.Click, _
+        SilverToolStripMenuItem7.Click, GrayToolStripMenuItem7.Click, OrangeToolStripMenuItem5.Click, BlueToolStripMenuItem7.Click, _
+        RedToolStripMenuItem8.Click, BlackToolStripMenuItem8.Click, YellowToolStripMenuItem11.Click, PurpleToolStripMenuItem8.Click, _
+        WhiteToolStripMenuItem8.Click, PinkToolStripMenuItem8.Click, GreenToolStripMenuItem8.Click, SilverToolStripMenuItem8.Click, _
+        GrayToolStripMenuItem8.Click, OrangeToolStripMenuItem6.Click, BlueToolStripMenuItem8.Click, RedToolStripMenuItem9.Click, _
+        BlackToolStripMenuItem9.Click, YellowToolStripMenuItem12.Click, PurpleToolStripMenuItem9.Click, WhiteToolStripMenuItem9.Click, _
+        PinkToolStripMenuItem9.Click, GreenToolStripMenuItem9.Click, SilverToolStripMenuItem9.Click, GrayToolStripMenuItem9.Click
+        Dim item As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
+        CancelEnding()
+        color = item.Text.ToLower
+        headingColor_H1(item.OwnerItem.Text.ToLower)
+    End Sub
+
     Private Sub RedToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles RedToolStripMenuItem1.Click
         If RichTextBox1.Text.Contains("</head>") = True Then
-            ' TrimEnd works on a character set, not the exact tag: it strips any trailing run of
-            ' <, /, h, e, a, d and >.
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            ' Only the closing head tag itself goes; bodyBgColor writes it again after the style.
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
         End If
         color = "red"
         bodyBgColor()
@@ -215,7 +246,7 @@ Partial Public Class Form1
 
     Private Sub BToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BToolStripMenuItem.Click
         If RichTextBox1.Text.Contains("</head>") = True Then
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
         End If
         color = "blue"
         bodyBgColor()
@@ -223,7 +254,7 @@ Partial Public Class Form1
 
     Private Sub YellowToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles YellowToolStripMenuItem1.Click
         If RichTextBox1.Text.Contains("</head>") = True Then
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
         End If
         color = "yellow"
         bodyBgColor()
@@ -231,7 +262,7 @@ Partial Public Class Form1
 
     Private Sub OrangeToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles OrangeToolStripMenuItem1.Click
         If RichTextBox1.Text.Contains("</head>") = True Then
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
         End If
         color = "orange"
         bodyBgColor()
@@ -239,7 +270,7 @@ Partial Public Class Form1
 
     Private Sub BlackToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles BlackToolStripMenuItem1.Click
         If RichTextBox1.Text.Contains("</head>") = True Then
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
         End If
         color = "black"
         bodyBgColor()
@@ -247,7 +278,7 @@ Partial Public Class Form1
 
     Private Sub PurpleToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PurpleToolStripMenuItem1.Click
         If RichTextBox1.Text.Contains("</head>") = True Then
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
         End If
         color = "purple"
         bodyBgColor()
@@ -255,11 +286,36 @@ Partial Public Class Form1
 
     Private Sub RedToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles RedToolStripMenuItem2.Click
         If RichTextBox1.Text.Contains("</head>") = True Then
-            RichTextBox1.Text = RichTextBox1.Text.TrimEnd(">"c, "d"c, "a"c, "e"c, "h"c, "/"c, "<"c)
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
         End If
         color = "orange"
         Paragraphcolor()
 
+    End Sub
+
+    ''' <summary>
+    ''' The other colours of Global > Body BgColor, Text Color and Paragraph Background: the
+    ''' clicked item's text is the colour and its parent chooses the style written.
+    ''' </summary>
+    Private Sub GlobalColorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles _
+        WhiteToolStripMenuItem.Click, PinkToolStripMenuItem.Click, GreenToolStripMenuItem.Click, SilverToolStripMenuItem.Click, _
+        GrayToolStripMenuItem.Click, YellowToolStripMenuItem2.Click, BlackToolStripMenuItem2.Click, YellowToolStripMenuItem5.Click, _
+        PurpleToolStripMenuItem2.Click, WhiteToolStripMenuItem1.Click, PinkToolStripMenuItem1.Click, GreenToolStripMenuItem1.Click, _
+        SilverToolStripMenuItem1.Click, GrayToolStripMenuItem1.Click, BlackToolStripMenuItem4.Click, YellowToolStripMenuItem7.Click, _
+        PurpleToolStripMenuItem4.Click, WhiteToolStripMenuItem3.Click, PinkToolStripMenuItem3.Click, GreenToolStripMenuItem3.Click, _
+        SilverToolStripMenuItem3.Click, GrayToolStripMenuItem3.Click
+        Dim item As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
+        If RichTextBox1.Text.Contains("</head>") = True Then
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
+        End If
+        color = item.Text.ToLower
+        If item.OwnerItem Is BodyBgColorToolStripMenuItem Then
+            bodyBgColor()
+        ElseIf item.OwnerItem Is TextColorToolStripMenuItem Then
+            Paragraphcolor()
+        Else
+            Paragraphbackcolor()
+        End If
     End Sub
 
 End Class
