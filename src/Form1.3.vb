@@ -20,8 +20,8 @@ Partial Public Class Form1
         ' Only the launch is guarded. If opera.exe can't be resolved, the exception text is shown
         ' and the temp file is left in place.
         Try
-
-            System.Diagnostics.Process.Start("opera.exe", td)
+            ' The path is quoted, as for Firefox, so that it reaches the browser as one argument.
+            System.Diagnostics.Process.Start("opera.exe", """" + td + """")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -40,7 +40,7 @@ Partial Public Class Form1
         End Using
 
         Try
-            System.Diagnostics.Process.Start("chrome.exe", td)
+            System.Diagnostics.Process.Start("chrome.exe", """" + td + """")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -36,6 +36,7 @@ Public Class FileAndEditTests
         Dim f = NewPage()
         Dim page = TempPage("<html><head><title>x</title></head><body><p>a</p></head></body></html>")
         Answer(Sub() f.OpenWebpageToolStripMenuItem.PerformClick(), Press("Yes"), FileName(page))
+        File.Delete(page)
         Assert.Equal("<html><head><title>x</title></head>", f.RichTextBox1.Text)
         Assert.Equal("<body><p>a</p></head></body></html>", f.RichTextBox2.Text)
         Assert.Equal("CSS HTML Notepad - " & Path.GetFileName(page), f.Text)
@@ -44,7 +45,9 @@ Public Class FileAndEditTests
     <Fact>
     Sub ToolbarOpenWithoutClosingHeadPutsAllInHead()
         Dim f = NewPage()
-        Answer(Sub() f.ToolStripButton2.PerformClick(), Press("Yes"), FileName(TempPage("<HTML><HEAD></HEAD><P>")))
+        Dim page = TempPage("<HTML><HEAD></HEAD><P>")
+        Answer(Sub() f.ToolStripButton2.PerformClick(), Press("Yes"), FileName(page))
+        File.Delete(page)
         Assert.Equal("<HTML><HEAD></HEAD><P>", f.RichTextBox1.Text)
         Assert.Equal("", f.RichTextBox2.Text)
     End Sub
@@ -70,6 +73,8 @@ Public Class FileAndEditTests
         f.RichTextBox2.Text = "<p>saved</p>"
         Answer(Sub() f.ToolStripButton3.PerformClick(), FileName(second))
         Assert.Equal(f.RichTextBox1.Text & "<p>saved</p>", File.ReadAllText(second))
+        File.Delete(target)
+        File.Delete(second)
     End Sub
 
     <Fact>
