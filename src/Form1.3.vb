@@ -471,7 +471,8 @@ Partial Public Class Form1
             RichTextBox1.Focus()
             indx = RichTextBox1.Find(Replace1.TextBox1.Text, RichTextBoxFinds.MatchCase)
             If indx >= 0 Then RichTextBox1.Select(indx, Replace1.TextBox1.Text.Length)
-            ' Find left the match selected, so assigning SelectedText replaces exactly that match.
+            ' The match is selected (Mono's Find does not select it), so assigning SelectedText
+            ' replaces exactly that match.
             RichTextBox1.SelectedText = Replace1.TextBox2.Text
             While indx >= 0
                 ' The search goes on right after the text just put in, so a replacement that holds
