@@ -9,7 +9,7 @@ Public Class BrowserTests
     <InlineData("ViewInInternetExplorerToolStripMenuItem", "iexplore.exe")>
     <InlineData("ViewInOperaToolStripMenuItem", "opera.exe")>
     <InlineData("ViewInGoogleChromeToolStripMenuItem", "chrome.exe")>
-    Sub PageIsWrittenAndTheBrowserStartedWithItsPath(item As String, browser As String)
+    Sub PageIsWrittenAndTheBrowserStartedWithItsPath(itemName As String, browser As String)
         ' A browser of that name, first on PATH, that writes down how it was started.
         Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
@@ -21,7 +21,7 @@ Public Class BrowserTests
         Try
             Dim f = NewPage()
             f.RichTextBox2.Text = "<body><p>seen</p></body></html>"
-            DirectCast(GetType(Form1).GetProperty(item, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripMenuItem).PerformClick()
+            Item(f, itemName).PerformClick()
             Dim waited = 0
             While Not File.Exists(record) AndAlso waited < 100
                 Threading.Thread.Sleep(50)

@@ -164,7 +164,7 @@ Public Class InsertTests
         Dim tags As Tag1 = CSS_Creator.My.MyProject.Forms.Tag1
         Assert.True(tags.Visible)
         tags.ListBox1.SelectedItem = "<b> </b>"
-        GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tags.ListBox1, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        DoubleClick(tags.ListBox1)
         Assert.StartsWith("<b> </b><body>", Body(f))
         tags.Close()
     End Sub
@@ -183,9 +183,9 @@ Public Class InsertTests
     <InlineData("RedToolStripMenuItem2", "body", "color:orange;")>
     <InlineData("RedToolStripMenuItem3", "p", "background-color:orange;")>
     <InlineData("BlackToolStripMenuItem3", "p", "color:black;")>
-    Sub GlobalColourItemsAddAStyleBeforeClosingHead(item As String, selector As String, rule As String)
+    Sub GlobalColourItemsAddAStyleBeforeClosingHead(itemName As String, selector As String, rule As String)
         Dim f = NewPage()
-        DirectCast(GetType(Form1).GetProperty(item, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripMenuItem).PerformClick()
+        Item(f, itemName).PerformClick()
         Assert.EndsWith("<meta charset="""">" & NL & "<style>" & NL & selector & NL & "{" & NL & rule & NL & "}" & NL & "</style>" & NL & "</head>", Head(f))
     End Sub
 End Class

@@ -4,10 +4,6 @@ Imports CSS_Creator
 ''' <summary>The menu and toolbar items joined to handlers, and the faults they ran into.</summary>
 Public Class MenuJoinTests
 
-    Private Shared Function Item(f As Form1, name As String) As ToolStripItem
-        Return DirectCast(GetType(Form1).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripItem)
-    End Function
-
     Private Shared Function Style(selector As String, rule As String) As String
         Return "<style>" & NL & selector & NL & "{" & NL & rule & NL & "}" & NL & "</style>"
     End Function

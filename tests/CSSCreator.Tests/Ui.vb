@@ -88,8 +88,18 @@ Module Ui
     Sub DoubleClickToolBox(f As Form1, entry As String)
         f.ListView1.SelectedItems.Clear()
         f.ListView1.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = entry).Selected = True
-        GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ListView1, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        DoubleClick(f.ListView1)
     End Sub
+
+    ''' <summary>Raises a control's MouseDoubleClick, as a double-click on its selected item.</summary>
+    Sub DoubleClick(c As Control)
+        GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>The menu or toolbar item of Form1 that has this name.</summary>
+    Function Item(f As Form1, name As String) As ToolStripItem
+        Return DirectCast(GetType(Form1).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripItem)
+    End Function
 
     ''' <summary>The body pane's text with line breaks as a plain LF.</summary>
     Function Body(f As Form1) As String
