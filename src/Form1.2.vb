@@ -484,8 +484,12 @@ Partial Public Class Form1
             RedoBodyCodeToolStripMenuItem.Enabled = False
         End If
         textLength = RichTextBox2.Text.Length
-        ' Typing colour goes back to black when the length differs from lenghtrich2.
-        If textLength <> lenghtrich2 Then RichTextBox2.SelectionColor = System.Drawing.Color.Black
+        ' Typing colour goes back to black when the length differs from lenghtrich2. Under Mono,
+        ' Redo leaves the caret where SelectionColor cannot find it until the caret is put back.
+        If textLength <> lenghtrich2 Then
+            RichTextBox2.Select(RichTextBox2.SelectionStart, 0)
+            RichTextBox2.SelectionColor = System.Drawing.Color.Black
+        End If
         ' The status bar shows combined line and character counts for head and body code together.
         ToolStripStatusLabel3.Text = CStr(RichTextBox1.Lines.Length + RichTextBox2.Lines.Length)
         ToolStripStatusLabel5.Text = CStr(RichTextBox1.Text.Length + RichTextBox2.Text.Length)

@@ -106,8 +106,10 @@ Partial Public Class Form1
         If RichTextBox1.CanRedo = True Then RedoHeadCodeToolStripMenuItem.Enabled = True Else RedoHeadCodeToolStripMenuItem.Enabled = False
         Dim changed As Integer = RichTextBox1.Text.Length
 
-        ' Typing colour is reset only when the length differs from lenghtrich1.
+        ' Typing colour is reset only when the length differs from lenghtrich1. Under Mono, Redo
+        ' leaves the caret where SelectionColor cannot find it until the caret is put back.
         If changed <> lenghtrich1 Then
+            RichTextBox1.Select(RichTextBox1.SelectionStart, 0)
             RichTextBox1.SelectionColor = System.Drawing.Color.Black
         End If
 

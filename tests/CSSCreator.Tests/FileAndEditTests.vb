@@ -86,24 +86,23 @@ Public Class FileAndEditTests
     End Sub
 
     <Fact>
-    Sub UndoAndRedoOfHeadAndBody()
+    Sub UndoAndRedoOfKeysTypedInAMiddleLine()
         Dim f = NewPage()
-        f.RichTextBox1.Select(0, 0)
-        f.RichTextBox1.SelectedText = "H"
-        f.RichTextBox2.Select(0, 0)
-        f.RichTextBox2.SelectedText = "B"
-        Assert.True(f.UndoToolStripMenuItem.Enabled)
-        Assert.True(f.UndoBodyCodeToolStripMenuItem.Enabled)
-        ' Mono's RichTextBox undoes one character more than was typed, so only the typed
-        ' character is looked for.
-        f.UndoToolStripMenuItem.PerformClick()
-        f.UndoBodyCodeToolStripMenuItem.PerformClick()
-        Assert.False(f.RichTextBox1.Text.StartsWith("H"))
-        Assert.False(f.RichTextBox2.Text.StartsWith("B"))
-        f.RedoHeadCodeToolStripMenuItem.PerformClick()
-        f.RedoBodyCodeToolStripMenuItem.PerformClick()
-        Assert.StartsWith("H", f.RichTextBox1.Text)
-        Assert.StartsWith("B", f.RichTextBox2.Text)
+        ' Typed with keys at the end of <head> and of </body>, lines that are not the last.
+        Dim undo As ToolStripItem() = {f.UndoToolStripMenuItem, f.UndoBodyCodeToolStripMenuItem}
+        Dim redo As ToolStripItem() = {f.RedoHeadCodeToolStripMenuItem, f.RedoBodyCodeToolStripMenuItem}
+        Dim panes As RichTextBox() = {f.RichTextBox1, f.RichTextBox2}
+        For i As Integer = 0 To 1
+            Dim pane As RichTextBox = panes(i)
+            Dim before As String = pane.Text
+            pane.Select(pane.Text.IndexOf(If(i = 0, "<head>", "</body>")) + If(i = 0, 6, 7), 0)
+            TypeKeys(pane, "XY")
+            Assert.Contains(">XY", pane.Text)
+            undo(i).PerformClick()
+            Assert.Equal(before, pane.Text)
+            redo(i).PerformClick()
+            Assert.Contains(">XY", pane.Text)
+        Next
     End Sub
 
     <Fact>

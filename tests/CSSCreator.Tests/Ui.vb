@@ -96,6 +96,27 @@ Module Ui
         GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11" (display As IntPtr, window As IntPtr, revertTo As Integer, time As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11" (display As IntPtr) As Integer
+
+    ''' <summary>
+    ''' Types keys into control c with SendKeys. Under Xvfb no window manager gives c's window
+    ''' the input focus that SendKeys needs, so it is given here as a user's click would.
+    ''' </summary>
+    Sub TypeKeys(c As Control, keys As String)
+        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(display, c.FindForm().Handle, 1, IntPtr.Zero)
+        XCloseDisplay(display)
+        Dim wait As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        While Form.ActiveForm IsNot c.FindForm() AndAlso wait.ElapsedMilliseconds < 2000
+            Application.DoEvents()
+        End While
+        c.Focus()
+        SendKeys.SendWait(keys)
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>The menu or toolbar item of Form1 that has this name.</summary>
     Function Item(f As Form1, name As String) As ToolStripItem
         Return DirectCast(GetType(Form1).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripItem)
