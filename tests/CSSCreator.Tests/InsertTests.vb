@@ -67,11 +67,13 @@ Public Class InsertTests
     <Fact>
     Sub ListDialogOrderedAndUnordered()
         Dim f = NewPage()
+        ' The items are typed one a line, with Enter between them.
         Answer(Sub() f.ListToolStripMenuItem.PerformClick(), Fill(Of Insert4)(Sub(d)
                                                                                  d.RadioButton1.Checked = True
-                                                                                 d.TextBox1.Text = "one" & vbCrLf & vbCrLf & "two"
+                                                                                 TypeKeys(d.TextBox1, "Bread{ENTER}Cake{ENTER}{ENTER}Milk")
+                                                                                 Assert.True(d.Visible)
                                                                              End Sub))
-        AssertInserted(f, "<ol>" & NL & "<li>one</li>" & NL & "<li>two</li>" & NL & "</ol>")
+        AssertInserted(f, "<ol>" & NL & "<li>Bread</li>" & NL & "<li>Cake</li>" & NL & "<li>Milk</li>" & NL & "</ol>")
         Answer(Sub() DoubleClickToolBox(f, "Insert List"), Fill(Of Insert4)(Sub(d)
                                                                                d.RadioButton2.Checked = True
                                                                                d.TextBox1.Text = "x"
