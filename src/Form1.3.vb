@@ -564,9 +564,9 @@ Partial Public Class Form1
 
     Private Sub InsertDateTimeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertDateTimeToolStripMenuItem.Click
 
-        ' The stamp goes at the very start of the head pane, ahead of <html>. DateTime.ToString
-        ' uses the current culture's format.
-        RichTextBox1.SelectionStart = 0
+        ' The stamp goes at the very start of the head pane, ahead of <html>, with nothing selected
+        ' so that no text is replaced. DateTime.ToString uses the current culture's format.
+        RichTextBox1.Select(0, 0)
         RichTextBox1.SelectedText = "<!--" & (System.DateTime.Now).ToString & "-->" & vbCrLf
     End Sub
 

@@ -148,9 +148,11 @@ Public Class FileAndEditTests
     <Fact>
     Sub FormatMenu()
         Dim f = NewPage()
-        f.RichTextBox1.Select(0, 0)
+        ' The stamp goes ahead of <html> and replaces nothing, even with the head code selected.
+        f.SelectHeadCodeToolStripMenuItem1.PerformClick()
         f.InsertDateTimeToolStripMenuItem.PerformClick()
         Assert.Matches("^<!--.+-->\r?\n<html>", f.RichTextBox1.Text)
+        Assert.EndsWith("</head>", f.RichTextBox1.Text)
         f.WordWrapToolStripMenuItem.Checked = Not f.RichTextBox1.WordWrap
         f.WordWrapToolStripMenuItem.PerformClick()
         Assert.Equal(f.WordWrapToolStripMenuItem.Checked, f.RichTextBox1.WordWrap)
