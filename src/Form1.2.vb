@@ -229,8 +229,7 @@ Partial Public Class Form1
         Dim a As Integer = 0
         Dim i As Char
         g = ""
-        ' The loop runs over the string read when it starts, so assigning RichTextBox2.Text inside
-        ' the loop does not change what is being scanned.
+        ' The loop runs over the string read when it starts; the box is written once, after it.
         For Each i In RichTextBox2.Text
             ' The counter a always equals g.Length, so Remove(a - 7, 7) cuts out the
             ' seven-character tag that was just completed.
@@ -239,16 +238,22 @@ Partial Public Class Form1
             If g.Contains("</body>") Then
                 a = (a - 7)
                 g = g.Remove(a, 7)
-                ' The box is rewritten only when a closing tag is removed. If neither tag is
-                ' present, the text is left untouched.
-                RichTextBox2.Text = g
+                ' The line break that AddEnding wrote before the tag goes with it.
+                If g.EndsWith(vbLf) Then g = g.Remove(g.Length - 1)
+                If g.EndsWith(vbCr) Then g = g.Remove(g.Length - 1)
+                a = g.Length
             End If
             If g.Contains("</html>") Then
                 a = (a - 7)
                 g = g.Remove(a, 7)
-                RichTextBox2.Text = g
+                If g.EndsWith(vbLf) Then g = g.Remove(g.Length - 1)
+                If g.EndsWith(vbCr) Then g = g.Remove(g.Length - 1)
+                a = g.Length
             End If
         Next
+        ' The box is rewritten, with what followed the tags, only when a closing tag was removed.
+        ' If neither tag is present, the text is left untouched.
+        If g <> RichTextBox2.Text Then RichTextBox2.Text = g
     End Sub
     ''' <summary>
     ''' Closing tags are appended only when missing, so this must run after CancelEnding, or new

@@ -16,7 +16,7 @@ Public Class InsertTests
         AssertInserted(f, "<b></b>")
         DoubleClickToolBox(f, "Input Type: Textbox")
         AssertInserted(f, "<input type= ""text"" name= """" value= """" size= """"></input>")
-        Assert.Contains("<b></b>" & NL, Body(f))
+        Assert.Contains("<b></b>" & NL & "<input", Body(f))
         Assert.Equal(1, Body(f).Split({"</body>"}, StringSplitOptions.None).Length - 1)
     End Sub
 

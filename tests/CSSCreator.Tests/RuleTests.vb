@@ -17,6 +17,10 @@ Public Class RuleTests
         Assert.Equal("<p>b</p>", f.RichTextBox2.Text)
         f.AddEnding()
         Assert.Equal("<p>b</p>" & NL & "</body>" & NL & "</html>", Body(f))
+        ' The line breaks before the tags go with them, and what follows the tags stays.
+        f.RichTextBox2.Text = "<body>" & vbNewLine & "<p>c</p>" & vbNewLine & "</body>" & vbNewLine & "</html>" & vbNewLine & "<!--end-->"
+        f.CancelEnding()
+        Assert.Equal("<body>" & NL & "<p>c</p>" & NL & "<!--end-->", Body(f))
     End Sub
 
     <Fact>
