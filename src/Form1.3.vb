@@ -204,19 +204,19 @@ Partial Public Class Form1
     Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click, ToolStripButton7.Click
 
         Try
-            ' Both panes are checked. If both have a selection, both are removed and the clipboard
-            ' ends with the body selection.
-            If RichTextBox1.SelectedText.Length > 0 Then
+            ' Only the pane that has focus is cut, as Paste pastes only into it: a selection left
+            ' in the other pane stays.
+            If RichTextBox1.Focused And RichTextBox1.SelectedText.Length > 0 Then
                 My.Computer.Clipboard.SetText(RichTextBox1.SelectedText)
                 RichTextBox1.SelectedText = ""
             End If
-            If RichTextBox2.SelectedText.Length > 0 Then
+            If RichTextBox2.Focused And RichTextBox2.SelectedText.Length > 0 Then
                 My.Computer.Clipboard.SetText(RichTextBox2.SelectedText)
                 RichTextBox2.SelectedText = ""
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -224,15 +224,15 @@ Partial Public Class Form1
 
         Try
 
-            If RichTextBox1.SelectedText.Length > 0 Then
+            If RichTextBox1.Focused And RichTextBox1.SelectedText.Length > 0 Then
                 My.Computer.Clipboard.SetText(RichTextBox1.SelectedText)
             End If
-            If RichTextBox2.SelectedText.Length > 0 Then
+            If RichTextBox2.Focused And RichTextBox2.SelectedText.Length > 0 Then
                 My.Computer.Clipboard.SetText(RichTextBox2.SelectedText)
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -44,15 +44,16 @@ Public Class MenuJoinTests
     <Fact>
     Sub ToolbarCutCopyPasteAndHelp()
         Dim f = NewPage()
+        f.RichTextBox1.Focus()
         f.RichTextBox1.Select(0, 6)
         f.ToolStripButton8.PerformClick()
         Assert.Equal("<html>", Clipboard.GetText())
         f.RichTextBox1.Select(0, 0)
+        f.RichTextBox2.Focus()
         f.RichTextBox2.Select(0, 6)
         f.ToolStripButton7.PerformClick()
         Assert.Equal("<body>", Clipboard.GetText())
         Assert.StartsWith(NL & "</body>", Body(f))
-        f.RichTextBox2.Focus()
         f.ToolStripButton9.PerformClick()
         Assert.StartsWith("<body>" & NL & "</body>", Body(f))
         Dim shown As Form = Nothing
