@@ -426,6 +426,8 @@ Partial Public Class Form1
     End Sub
 
     Sub find()
+        ' Nothing is searched for an empty Find What: Mono's RichTextBox.Find throws on it.
+        If Find_Text.TextBox1.Text = "" Then Exit Sub
         ' Every match in both panes takes the colour picked in Find_Text (indexes 0–3).
         Dim findColor As System.Drawing.Color = System.Drawing.Color.Red
         If Find_Text.ComboBox1.SelectedIndex = 1 Then
@@ -465,6 +467,9 @@ Partial Public Class Form1
         Replace1.ShowDialog()
     End Sub
     Sub replace2()
+        ' Nothing is replaced for an empty search text, which Contains finds everywhere and Mono's
+        ' Find throws on.
+        If Replace1.TextBox1.Text = "" Then Exit Sub
         Dim indx As Integer
         ' Contains is checked first so the pane is not focused or changed when the text is absent.
         If RichTextBox1.Text.Contains(Replace1.TextBox1.Text) Then

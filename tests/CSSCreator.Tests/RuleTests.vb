@@ -26,6 +26,8 @@ Public Class RuleTests
     <Fact>
     Sub FindColoursMatchesInBothPanes()
         Dim f = NewPage()
+        ' An empty Find What finds nothing and leaves the program running.
+        Answer(Sub() f.FindToolStripMenuItem.PerformClick(), Fill(Of Find_Text)(Sub(d) d.TextBox1.Text = ""))
         Answer(Sub() f.FindToolStripMenuItem.PerformClick(), Fill(Of Find_Text)(Sub(d) d.TextBox1.Text = "html"))
         Dim headAt = f.RichTextBox1.Text.IndexOf("html")
         f.RichTextBox1.Select(headAt, 4)
@@ -52,5 +54,8 @@ Public Class RuleTests
                                                                                      End Sub))
         Assert.Equal("<i>b</i>", f.RichTextBox1.Text)
         Assert.Equal("<body><i>c</i></body>", f.RichTextBox2.Text)
+        ' An empty search text replaces nothing.
+        Answer(Sub() f.ReplaceTextToolStripMenuItem.PerformClick(), Fill(Of Replace1)(Sub(d) d.TextBox2.Text = "x"))
+        Assert.Equal("<i>b</i>", f.RichTextBox1.Text)
     End Sub
 End Class
