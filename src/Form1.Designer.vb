@@ -242,7 +242,7 @@ Partial Class Form1
     Private bodyBgColorcode As String
     Private bodypcolor As String
     Private unique As Integer
-    Private Char1 As String = """"
+    Private quote As String = """"
     Private color As String
     Private endhead As String
     Private endhtml As String

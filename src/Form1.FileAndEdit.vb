@@ -615,8 +615,8 @@ Partial Public Class Form1
 
 
     Private Sub ClearTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearTextToolStripMenuItem.Click
-        ' Char1 is placed around each attribute value, in the usual place of the quote character.
-        starthtml = "<html>" & vbCrLf & "<head>" & vbCrLf & "<title></title>" & vbCrLf & "<meta name=" & Char1 & "description" & Char1 & " content=" & Char1 & Char1 & ">" & vbCrLf & "<meta name=" & Char1 & "keywords" & Char1 & " content=" & Char1 & Char1 & ">" & vbCrLf & "<meta name=" & Char1 & "author" & Char1 & " content=" & Char1 & Char1 & ">" & vbCrLf & "<meta charset=" & Char1 & Char1 & ">" & vbCrLf
+        ' Each attribute value is put between quotes.
+        starthtml = "<html>" & vbCrLf & "<head>" & vbCrLf & "<title></title>" & vbCrLf & "<meta name=" & quote & "description" & quote & " content=" & quote & quote & ">" & vbCrLf & "<meta name=" & quote & "keywords" & quote & " content=" & quote & quote & ">" & vbCrLf & "<meta name=" & quote & "author" & quote & " content=" & quote & quote & ">" & vbCrLf & "<meta charset=" & quote & quote & ">" & vbCrLf
         endhead = "</head>"
 
         endhtml = vbCrLf & "</body></html>"

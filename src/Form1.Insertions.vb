@@ -159,38 +159,38 @@ Partial Public Class Form1
 
     Private Sub TextBoxToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TextBoxToolStripMenuItem.Click
         Call CancelEnding()
-        ' Attribute values are wrapped in Char1 and left empty for the user to fill in.
-        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + Char1 + "text" + Char1 + " name= " + Char1 + Char1 + " value= " + Char1 + Char1 + " size= " + Char1 + Char1 + "></input>"
+        ' Attribute values are put between quotes and left empty for the user to fill in.
+        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + quote + "text" + quote + " name= " + quote + quote + " value= " + quote + quote + " size= " + quote + quote + "></input>"
         Call AddEnding()
     End Sub
 
     Private Sub PasswordToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PasswordToolStripMenuItem.Click
         Call CancelEnding()
-        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + Char1 + "password" + Char1 + " name= " + Char1 + Char1 + " value= " + Char1 + Char1 + " size= " + Char1 + Char1 + "></input>"
+        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + quote + "password" + quote + " name= " + quote + quote + " value= " + quote + quote + " size= " + quote + quote + "></input>"
         Call AddEnding()
     End Sub
 
     Private Sub RadioButtonToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RadioButtonToolStripMenuItem.Click
         Call CancelEnding()
-        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + Char1 + "radio" + Char1 + " name= " + Char1 + Char1 + " value= " + Char1 + Char1 + "></input>"
+        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + quote + "radio" + quote + " name= " + quote + quote + " value= " + quote + quote + "></input>"
         Call AddEnding()
     End Sub
 
     Private Sub CheckboxToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CheckboxToolStripMenuItem.Click
         Call CancelEnding()
-        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + Char1 + "checkbox" + Char1 + " name= " + Char1 + Char1 + " value= " + Char1 + Char1 + "></input>"
+        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + quote + "checkbox" + quote + " name= " + quote + quote + " value= " + quote + quote + "></input>"
         Call AddEnding()
     End Sub
 
     Private Sub TextAreaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TextAreaToolStripMenuItem.Click
         Call CancelEnding()
-        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<textarea name= " + Char1 + Char1 + " cols=" + Char1 + Char1 + " rows=" + Char1 + Char1 + "></textarea>"
+        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<textarea name= " + quote + quote + " cols=" + quote + quote + " rows=" + quote + quote + "></textarea>"
         Call AddEnding()
     End Sub
 
     Private Sub SubmitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SubmitToolStripMenuItem.Click
         Call CancelEnding()
-        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + Char1 + "submit" + Char1 + " value=" + Char1 + "Submit" + Char1 + "></input>"
+        RichTextBox2.Text = RichTextBox2.Text + vbNewLine + "<input type= " + quote + "submit" + quote + " value=" + quote + "Submit" + quote + "></input>"
         Call AddEnding()
     End Sub
 #End Region

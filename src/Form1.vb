@@ -22,14 +22,14 @@ Partial Public Class Form1
             RichTextBox2.Text = RichTextBox2.Text & vbNewLine
         End If
         addstyle = "<style>" & vbNewLine & level & " ." & unique.ToString & vbNewLine & "{" & vbNewLine & "color:" & color & ";" & vbNewLine & "}" & vbNewLine & "</style>"
-        RichTextBox2.Text = RichTextBox2.Text & addstyle & vbNewLine & "<" & level & "><span class=" & Char1 & unique.ToString & Char1 & ">Edit in Code!</span></" & level & ">"
+        RichTextBox2.Text = RichTextBox2.Text & addstyle & vbNewLine & "<" & level & "><span class=" & quote & unique.ToString & quote & ">Edit in Code!</span></" & level & ">"
         AddEnding()
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The head is left open here and closed by endhead, so style blocks can later be inserted
         ' before "</head>".
-        starthtml = "<html>" & vbNewLine & "<head>" & vbNewLine & "<title></title>" & vbNewLine & "<meta name=" & Char1 & "description" & Char1 & " content=" & Char1 & Char1 & ">" & vbNewLine & "<meta name=" & Char1 & "keywords" & Char1 & " content=" & Char1 & Char1 & ">" & vbNewLine & "<meta name=" & Char1 & "author" & Char1 & " content=" & Char1 & Char1 & ">" & vbNewLine & "<meta charset=" & Char1 & Char1 & ">" & vbNewLine
+        starthtml = "<html>" & vbNewLine & "<head>" & vbNewLine & "<title></title>" & vbNewLine & "<meta name=" & quote & "description" & quote & " content=" & quote & quote & ">" & vbNewLine & "<meta name=" & quote & "keywords" & quote & " content=" & quote & quote & ">" & vbNewLine & "<meta name=" & quote & "author" & quote & " content=" & quote & quote & ">" & vbNewLine & "<meta charset=" & quote & quote & ">" & vbNewLine
         endhead = "</head>"
         endhtml = vbNewLine & "</body></html>"
         endhtml = "<body>" & vbNewLine & "</body>" & vbNewLine & "</html>"

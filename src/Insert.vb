@@ -1,11 +1,11 @@
 Public Class Insert
 
 #Region "Insert Paragraph"
-    Dim char1 As String = """"
+    Dim quote As String = """"
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The new paragraph is added between CancelEnding and AddEnding, so keep that order.
         My.Forms.Form1.CancelEnding()
-        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<p><font color =" & char1 & ComboBox1.SelectedItem.ToString & char1 & " size=" & char1 & TextBox2.Text & char1 & ">" & TextBox1.Text & "</font></p>"
+        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<p><font color =" & quote & ComboBox1.SelectedItem.ToString & quote & " size=" & quote & TextBox2.Text & quote & ">" & TextBox1.Text & "</font></p>"
         My.Forms.Form1.AddEnding()
         Me.Close()
     End Sub

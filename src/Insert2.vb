@@ -1,10 +1,10 @@
 Public Class Insert2
 
 #Region "Insert Font"
-    Dim char1 As String = """"
+    Dim quote As String = """"
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         My.Forms.Form1.CancelEnding()
-        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<font face=" & char1 & TextBox2.Text & char1 & " color=" & char1 & ComboBox1.SelectedItem.ToString & char1 & " size=" & char1 & TextBox3.Text & char1 & ">" & TextBox1.Text & "</font>"
+        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<font face=" & quote & TextBox2.Text & quote & " color=" & quote & ComboBox1.SelectedItem.ToString & quote & " size=" & quote & TextBox3.Text & quote & ">" & TextBox1.Text & "</font>"
         My.Forms.Form1.AddEnding()
         Me.Close()
     End Sub

@@ -1,10 +1,10 @@
 Public Class Insert3
 
 #Region "Insert Image"
-    Dim char1 As String = """"
+    Dim quote As String = """"
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         My.Forms.Form1.CancelEnding()
-        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<img src=" & char1 & TextBox1.Text & char1 & " width=" & char1 & TextBox2.Text & char1 & " height=" & char1 & TextBox3.Text & char1 & ">"
+        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<img src=" & quote & TextBox1.Text & quote & " width=" & quote & TextBox2.Text & quote & " height=" & quote & TextBox3.Text & quote & ">"
         My.Forms.Form1.AddEnding()
         Me.Close()
     End Sub

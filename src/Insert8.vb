@@ -1,10 +1,10 @@
 Public Class Insert8
 
 #Region "Insert iFrame"
-    Dim char1 As String = """"
+    Dim quote As String = """"
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         My.Forms.Form1.CancelEnding()
-        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<iframe src=" & char1 & TextBox1.Text & char1 & " width=" & char1 & TextBox2.Text & char1 & " height=" & char1 & TextBox3.Text & char1 & "></iframe>"
+        My.Forms.Form1.RichTextBox2.Text = My.Forms.Form1.RichTextBox2.Text & vbCrLf & "<iframe src=" & quote & TextBox1.Text & quote & " width=" & quote & TextBox2.Text & quote & " height=" & quote & TextBox3.Text & quote & "></iframe>"
         My.Forms.Form1.AddEnding()
         Me.Close()
     End Sub

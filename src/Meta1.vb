@@ -1,6 +1,6 @@
 Public Class Meta1
 
-    Dim char1 As String = """"
+    Dim quote As String = """"
 
     Private Sub Meta1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Text = ""
@@ -10,9 +10,9 @@ Public Class Meta1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        FillMeta("name=" & char1 & "description" & char1 & " content=", TextBox1.Text)
-        FillMeta("name=" & char1 & "keywords" & char1 & " content=", TextBox2.Text)
-        FillMeta("name=" & char1 & "author" & char1 & " content=", TextBox3.Text)
+        FillMeta("name=" & quote & "description" & quote & " content=", TextBox1.Text)
+        FillMeta("name=" & quote & "keywords" & quote & " content=", TextBox2.Text)
+        FillMeta("name=" & quote & "author" & quote & " content=", TextBox3.Text)
         FillMeta("charset=", TextBox4.Text)
         Me.Close()
     End Sub
@@ -22,9 +22,9 @@ Public Class Meta1
     ''' "&lt;title&gt;&lt;/title&gt;". A tag that already holds a value is left as it is.
     ''' </summary>
     Private Sub FillMeta(ByVal attributes As String, ByVal value As String)
-        Dim emptyTag As String = "<meta " & attributes & char1 & char1 & ">"
+        Dim emptyTag As String = "<meta " & attributes & quote & quote & ">"
         If Form1.RichTextBox1.Text.Contains(emptyTag) Then
-            Form1.RichTextBox1.Text = Replace(Form1.RichTextBox1.Text, emptyTag, "<meta " & attributes & char1 & value & char1 & ">", 1, 1)
+            Form1.RichTextBox1.Text = Replace(Form1.RichTextBox1.Text, emptyTag, "<meta " & attributes & quote & value & quote & ">", 1, 1)
         End If
     End Sub
 End Class

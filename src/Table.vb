@@ -1,9 +1,9 @@
 Public Class Table
 
 #Region "Insert Table"
-    Dim char1 As String = """"
+    Dim quote As String = """"
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim code As String = "<table border=" & char1 & "1" & char1 & ">"
+        Dim code As String = "<table border=" & quote & "1" & quote & ">"
         ' One <tr> line a row, holding one empty <td></td> a column.
         For row As Integer = 1 To CInt(NumericUpDown1.Value)
             code = code & vbCrLf & "<tr>"
