@@ -644,15 +644,15 @@ Partial Public Class Form1
 
             Dim LookFor As String = "</head>"
 
-            ' Only the last closing head tag goes; Paragraphcolor1 writes it again after the style.
+            ' Only the last closing head tag goes; Paragraphcolor writes it again after the style.
             RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
 
         End If
 
-        ' Paragraphcolor1 reads the colour name from this form field, so it must be set before the
+        ' Paragraphcolor reads the colour name from this form field, so it must be set before the
         ' call. The other colour handlers follow the same order.
         color = "black"
-        Paragraphcolor1()
+        Paragraphcolor()
 
 
     End Sub
@@ -668,7 +668,7 @@ Partial Public Class Form1
         End If
 
         color = "yellow"
-        Paragraphcolor1()
+        Paragraphcolor()
 
     End Sub
 
@@ -683,7 +683,7 @@ Partial Public Class Form1
         End If
 
         color = "purple"
-        Paragraphcolor1()
+        Paragraphcolor()
 
     End Sub
 
@@ -698,7 +698,7 @@ Partial Public Class Form1
         End If
 
         color = "white"
-        Paragraphcolor1()
+        Paragraphcolor()
 
     End Sub
 
@@ -713,7 +713,7 @@ Partial Public Class Form1
         End If
 
         color = "pink"
-        Paragraphcolor1()
+        Paragraphcolor()
 
     End Sub
 
@@ -728,7 +728,7 @@ Partial Public Class Form1
         End If
 
         color = "green"
-        Paragraphcolor1()
+        Paragraphcolor()
 
     End Sub
 
@@ -743,7 +743,7 @@ Partial Public Class Form1
         End If
 
         color = "silver"
-        Paragraphcolor1()
+        Paragraphcolor()
 
     End Sub
 
@@ -758,7 +758,7 @@ Partial Public Class Form1
         End If
 
         color = "gray"
-        Paragraphcolor1()
+        Paragraphcolor()
 
     End Sub
 

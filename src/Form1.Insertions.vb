@@ -5,7 +5,7 @@ Partial Public Class Form1
     Dim a As Integer
 
 #Region "Live Preview Changes"
-    Sub Paragraphcolor()
+    Sub bodyTextColor()
 
         ' Each call appends another style block, and earlier blocks stay. For the same selector,
         ' the later block wins in the CSS cascade.
@@ -73,9 +73,9 @@ Partial Public Class Form1
             RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "orange"
-        Paragraphcolor1()
+        Paragraphcolor()
     End Sub
-    Sub Paragraphcolor1()
+    Sub Paragraphcolor()
         Dim kolor As String
         kolor = "<style>" + vbNewLine + "p" + vbNewLine + "{" + vbNewLine + "color:" + color + ";" + vbNewLine + "}" + vbNewLine + "</style>"
         RichTextBox1.Text += kolor
@@ -95,7 +95,7 @@ Partial Public Class Form1
             RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "blue"
-        Paragraphcolor1()
+        Paragraphcolor()
 
     End Sub
 
@@ -105,7 +105,7 @@ Partial Public Class Form1
             RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "red"
-        Paragraphcolor1()
+        Paragraphcolor()
     End Sub
 
 #End Region
@@ -430,7 +430,7 @@ Partial Public Class Form1
             RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
         End If
         color = "blue"
-        Paragraphcolor()
+        bodyTextColor()
         Exit Sub
     End Sub
 

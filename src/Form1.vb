@@ -2,17 +2,17 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub OrangeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OrangeToolStripMenuItem.Click
-        ' CancelEnding runs before the heading is built and headingColor_H1 calls AddEnding
+        ' CancelEnding runs before the heading is built and headingColor calls AddEnding
         ' afterwards, so the two calls bracket every insertion.
         CancelEnding()
         color = "orange"
-        headingColor_H1()
+        headingColor()
     End Sub
     ''' <summary>
     ''' Reads the shared color field, so callers set color before calling. level is the heading's
     ''' tag, h1 to h6.
     ''' </summary>
-    Sub headingColor_H1(Optional ByVal level As String = "h1")
+    Sub headingColor(Optional ByVal level As String = "h1")
         ' The counter goes up before use, so each heading gets a new number and its style selector
         ' and span class share it.
         unique += 1
@@ -160,32 +160,32 @@ Partial Public Class Form1
     Private Sub BlueToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BlueToolStripMenuItem.Click
         CancelEnding()
         color = "blue"
-        headingColor_H1()
+        headingColor()
     End Sub
 
     Private Sub RedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RedToolStripMenuItem.Click
         CancelEnding()
         color = "red"
-        headingColor_H1()
+        headingColor()
 
     End Sub
 
     Private Sub BlackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BlackToolStripMenuItem.Click
         CancelEnding()
         color = "black"
-        headingColor_H1()
+        headingColor()
     End Sub
 
     Private Sub YellowToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YellowToolStripMenuItem.Click
         CancelEnding()
         color = "yellow"
-        headingColor_H1()
+        headingColor()
     End Sub
 
     Private Sub PurpleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurpleToolStripMenuItem.Click
         CancelEnding()
         color = "purple"
-        headingColor_H1()
+        headingColor()
     End Sub
 
     ''' <summary>
@@ -211,7 +211,7 @@ Partial Public Class Form1
         Dim item As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         CancelEnding()
         color = item.Text.ToLower
-        headingColor_H1(item.OwnerItem.Text.ToLower)
+        headingColor(item.OwnerItem.Text.ToLower)
     End Sub
 
     Private Sub RedToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles RedToolStripMenuItem1.Click
@@ -291,7 +291,7 @@ Partial Public Class Form1
             RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf("</head>"), 7)
         End If
         color = "orange"
-        Paragraphcolor()
+        bodyTextColor()
 
     End Sub
 
@@ -314,7 +314,7 @@ Partial Public Class Form1
         If item.OwnerItem Is BodyBgColorToolStripMenuItem Then
             bodyBgColor()
         ElseIf item.OwnerItem Is TextColorToolStripMenuItem Then
-            Paragraphcolor()
+            bodyTextColor()
         Else
             Paragraphbackcolor()
         End If
