@@ -246,11 +246,11 @@ Partial Class Form1
     Private color As String
     Private endhead As String
     Private endhtml As String
-    Private line As String
+    Private fileText As String
     Private word As String
-    Private s As String
+    Private readSoFar As String
     Private search As String
-    Private g As String
+    Private stripped As String
     Private lenghtrich1 As Integer
     Private lenghtrich2 As Integer
     Private highlighting As Boolean

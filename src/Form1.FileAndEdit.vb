@@ -67,27 +67,27 @@ Partial Public Class Form1
                 If OpenFileDialog1.FileName = "" Then
                     ToolStripStatusLabel1.Text = "  Ready"
                 Else
-                    ' Both panes and the accumulator s are reset so the new file doesn't append to
-                    ' the old text.
+                    ' Both panes and the accumulator readSoFar are reset so the new file doesn't
+                    ' append to the old text.
                     RichTextBox1.Text = ""
                     RichTextBox2.Text = ""
-                    s = ""
+                    readSoFar = ""
 
                     ' Create an instance of StreamReader to read from a file.
 
                     Using sr As StreamReader = New StreamReader(filePath)
 
-                        line = sr.ReadToEnd()
+                        fileText = sr.ReadToEnd()
 
                         ' Splits the file at the first "</head>". Characters go to the head pane
-                        ' until s contains it. The ">" that completes the match lands in the body
-                        ' pane, and on the next character it is moved back. Example:
+                        ' until readSoFar contains it. The ">" that completes the match lands in the
+                        ' body pane, and on the next character it is moved back. Example:
                         ' "<head></head><p>" gives head "<head></head>" and body "<p>". The match
                         ' is case-sensitive, so a file with only "</HEAD>", or no closing head
                         ' tag, goes wholly to the head pane.
-                        For Each c As Char In line
-                            s = s & c
-                            If s.Contains("</head>") Then
+                        For Each c As Char In fileText
+                            readSoFar = readSoFar & c
+                            If readSoFar.Contains("</head>") Then
                                 ' This is true only on the character right after the match, when
                                 ' the body pane holds just the ">" that closed the tag.
                                 If RichTextBox2.Text.Length = 1 And RichTextBox2.Text = ">" Then 'Check if this char was belong to <head> tag ex. [<head>] add the last caracter ">" in head textbox.
@@ -133,16 +133,16 @@ Partial Public Class Form1
                 Else
                     RichTextBox1.Text = ""
                     RichTextBox2.Text = ""
-                    s = ""
+                    readSoFar = ""
                     ' Create an instance of StreamReader to read from a file.
 
                     Using sr As StreamReader = New StreamReader(filePath)
 
-                        line = sr.ReadToEnd()
+                        fileText = sr.ReadToEnd()
 
-                        For Each c As Char In line
-                            s = s & c
-                            If s.Contains("</head>") Then
+                        For Each c As Char In fileText
+                            readSoFar = readSoFar & c
+                            If readSoFar.Contains("</head>") Then
                                 If RichTextBox2.Text.Length = 1 And RichTextBox2.Text = ">" Then 'Check if this char was belong to <head> tag ex. [<head>] add the last caracter ">" in head textbox.
                                     RichTextBox1.Text = RichTextBox1.Text & ">"
                                     RichTextBox2.Text = ""
@@ -362,14 +362,14 @@ Partial Public Class Form1
 
         ' Only the margin rectangle is drawn. The loop below counts lines without drawing text.
         e.Graphics.DrawRectangle(Pens.Red, e.MarginBounds)
-        ' a is a form field, so each page resumes where the last one stopped. Example: with a = 0
-        ' and 60 lines, count passes 59 at i = 59, so a = 59 and another page is requested. When
-        ' the count reaches 100 without filling a page, HasMorePages stays False and printing
-        ' ends.
-        For i = a To 100
+        ' pageStart is a form field, so each page resumes where the last one stopped. Example:
+        ' with pageStart = 0 and 60 lines, count passes 59 at i = 59, so pageStart = 59 and another
+        ' page is requested. When the count reaches 100 without filling a page, HasMorePages stays
+        ' False and printing ends.
+        For i = pageStart To 100
             count = count + 1
             If count > linesPerPage - 1 Then
-                a = i
+                pageStart = i
                 e.HasMorePages = True
                 Exit Sub
 

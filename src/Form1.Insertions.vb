@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim a As Integer
+    Dim pageStart As Integer
 
 #Region "Live Preview Changes"
     Sub bodyTextColor()
@@ -226,34 +226,34 @@ Partial Public Class Form1
     ''' before them. AddEnding then puts them back at the end.
     ''' </summary>
     Sub CancelEnding()
-        Dim a As Integer = 0
-        Dim i As Char
-        g = ""
+        Dim length As Integer = 0
+        Dim c As Char
+        stripped = ""
         ' The loop runs over the string read when it starts; the box is written once, after it.
-        For Each i In RichTextBox2.Text
-            ' The counter a always equals g.Length, so Remove(a - 7, 7) cuts out the
-            ' seven-character tag that was just completed.
-            a = a + 1
-            g = g & i
-            If g.Contains("</body>") Then
-                a = (a - 7)
-                g = g.Remove(a, 7)
+        For Each c In RichTextBox2.Text
+            ' The counter length always equals stripped.Length, so Remove(length - 7, 7) cuts out
+            ' the seven-character tag that was just completed.
+            length = length + 1
+            stripped = stripped & c
+            If stripped.Contains("</body>") Then
+                length = (length - 7)
+                stripped = stripped.Remove(length, 7)
                 ' The line break that AddEnding wrote before the tag goes with it.
-                If g.EndsWith(vbLf) Then g = g.Remove(g.Length - 1)
-                If g.EndsWith(vbCr) Then g = g.Remove(g.Length - 1)
-                a = g.Length
+                If stripped.EndsWith(vbLf) Then stripped = stripped.Remove(stripped.Length - 1)
+                If stripped.EndsWith(vbCr) Then stripped = stripped.Remove(stripped.Length - 1)
+                length = stripped.Length
             End If
-            If g.Contains("</html>") Then
-                a = (a - 7)
-                g = g.Remove(a, 7)
-                If g.EndsWith(vbLf) Then g = g.Remove(g.Length - 1)
-                If g.EndsWith(vbCr) Then g = g.Remove(g.Length - 1)
-                a = g.Length
+            If stripped.Contains("</html>") Then
+                length = (length - 7)
+                stripped = stripped.Remove(length, 7)
+                If stripped.EndsWith(vbLf) Then stripped = stripped.Remove(stripped.Length - 1)
+                If stripped.EndsWith(vbCr) Then stripped = stripped.Remove(stripped.Length - 1)
+                length = stripped.Length
             End If
         Next
         ' The box is rewritten, with what followed the tags, only when a closing tag was removed.
         ' If neither tag is present, the text is left untouched.
-        If g <> RichTextBox2.Text Then RichTextBox2.Text = g
+        If stripped <> RichTextBox2.Text Then RichTextBox2.Text = stripped
     End Sub
     ''' <summary>
     ''' Closing tags are appended only when missing, so this must run after CancelEnding, or new
