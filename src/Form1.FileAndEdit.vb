@@ -108,8 +108,7 @@ Partial Public Class Form1
                     ' The tab text includes a trailing space and must match exactly, or the
                     ' preview is not refreshed.
                     If TabControl1.SelectedTab.Text = "Live Preview " Then
-                        Dim alltext As String = RichTextBox1.Text + RichTextBox2.Text
-                        WebBrowser1.DocumentText = alltext
+                        WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
                     End If
                     Me.Text = "CSS HTML Notepad - " & Path.GetFileName(filePath)
 
@@ -159,8 +158,7 @@ Partial Public Class Form1
                     Cursor.Current = Cursors.Arrow
                     ToolStripStatusLabel1.Text = "  Ready"
                     If TabControl1.SelectedTab.Text = "Live Preview " Then
-                        Dim alltext As String = RichTextBox1.Text + RichTextBox2.Text
-                        WebBrowser1.DocumentText = alltext
+                        WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
                     End If
                     Me.Text = "CSS HTML Notepad - " & Path.GetFileName(filePath)
                 End If

@@ -20,11 +20,9 @@ Partial Public Class Form1
         ' The tab text includes a trailing space and must match exactly, or the preview is not
         ' refreshed.
         If TabControl1.SelectedTab.Text = "Live Preview " Then
-            Dim livewpversion2 As String
             ' The preview is always the head code followed by the body code, with nothing in
             ' between.
-            livewpversion2 = RichTextBox1.Text + RichTextBox2.Text
-            WebBrowser1.DocumentText = livewpversion2
+            WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
         End If
     End Sub
 
@@ -37,17 +35,13 @@ Partial Public Class Form1
         Paragraphbackcolor()
     End Sub
     Sub Paragraphbackcolor()
-        Dim pback As String
-        pback = "<style>" + vbNewLine + "p" + vbNewLine + "{" + vbNewLine + "background-color:" + color + ";" + vbNewLine + "}" + vbNewLine + "</style>"
-        RichTextBox1.Text += pback
+        RichTextBox1.Text += "<style>" + vbNewLine + "p" + vbNewLine + "{" + vbNewLine + "background-color:" + color + ";" + vbNewLine + "}" + vbNewLine + "</style>"
         RichTextBox1.Text += vbNewLine + "</head>"
         RichTextBox1.SelectionStart = RichTextBox1.Text.Length - 8
         RichTextBox1.ScrollToCaret()
         RichTextBox1.Focus()
         If TabControl1.SelectedTab.Text = "Live Preview " Then
-            Dim afterbackcolor As String
-            afterbackcolor = RichTextBox1.Text + RichTextBox2.Text
-            WebBrowser1.DocumentText = afterbackcolor
+            WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
         End If
     End Sub
     Private Sub BlueToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles BlueToolStripMenuItem2.Click
@@ -76,17 +70,13 @@ Partial Public Class Form1
         Paragraphcolor()
     End Sub
     Sub Paragraphcolor()
-        Dim kolor As String
-        kolor = "<style>" + vbNewLine + "p" + vbNewLine + "{" + vbNewLine + "color:" + color + ";" + vbNewLine + "}" + vbNewLine + "</style>"
-        RichTextBox1.Text += kolor
+        RichTextBox1.Text += "<style>" + vbNewLine + "p" + vbNewLine + "{" + vbNewLine + "color:" + color + ";" + vbNewLine + "}" + vbNewLine + "</style>"
         RichTextBox1.Text += vbNewLine + "</head>"
         RichTextBox1.SelectionStart = RichTextBox1.Text.Length - 8
         RichTextBox1.ScrollToCaret()
         RichTextBox1.Focus()
         If TabControl1.SelectedTab.Text = "Live Preview " Then
-            Dim afterpcolor As String
-            afterpcolor = RichTextBox1.Text + RichTextBox2.Text
-            WebBrowser1.DocumentText = afterpcolor
+            WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
         End If
     End Sub
     Private Sub BlueToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles BlueToolStripMenuItem3.Click
@@ -278,9 +268,7 @@ Partial Public Class Form1
         RichTextBox2.Focus()
 
         If TabControl1.SelectedTab.Text = "Live Preview " Then
-            Dim afterbackcolor As String
-            afterbackcolor = RichTextBox1.Text + RichTextBox2.Text
-            WebBrowser1.DocumentText = afterbackcolor
+            WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
         End If
     End Sub
 
@@ -304,9 +292,7 @@ Partial Public Class Form1
         Insert8.ShowDialog()
     End Sub
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs)
-        Dim ss As Integer
-        ss = 0
-        ListView1.Columns.Item(0).ImageKey = CStr(ss)
+        ListView1.Columns.Item(0).ImageKey = "0"
     End Sub
 
     ''' <summary>
@@ -392,9 +378,7 @@ Partial Public Class Form1
 
     Private Sub TabControl1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         If TabControl1.SelectedTab.Text = "Live Preview " Then
-            Dim livewpversion As String
-            livewpversion = RichTextBox1.Text + RichTextBox2.Text
-            WebBrowser1.DocumentText = livewpversion
+            WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
 
         End If
     End Sub

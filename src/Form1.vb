@@ -55,8 +55,7 @@ Partial Public Class Form1
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)
-        Dim text As String = RichTextBox1.Text & RichTextBox2.Text
-        WebBrowser1.DocumentText = text
+        WebBrowser1.DocumentText = RichTextBox1.Text & RichTextBox2.Text
 
     End Sub
 
@@ -241,8 +240,7 @@ Partial Public Class Form1
         ' The tab text has a trailing space and must match it exactly, or the preview is not
         ' refreshed.
         If TabControl1.SelectedTab.Text = "Live Preview " Then
-            Dim text As String = RichTextBox1.Text & RichTextBox2.Text
-            WebBrowser1.DocumentText = text
+            WebBrowser1.DocumentText = RichTextBox1.Text & RichTextBox2.Text
         End If
     End Sub
 

@@ -6,10 +6,8 @@ Public Class Title1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim Index As Integer
-        Dim M As Integer
-        M = Form1.RichTextBox1.Lines.Length - 1
 
-        For Index = 0 To M
+        For Index = 0 To Form1.RichTextBox1.Lines.Length - 1
             ' Only an exact, unindented "<title></title>" line matches, so the spaced tag from the
             ' tag list does not.
             If Form1.RichTextBox1.Lines(Index) = "<title></title>" Then
