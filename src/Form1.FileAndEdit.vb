@@ -342,15 +342,10 @@ Partial Public Class Form1
         Dim count As Integer
 
         Dim pageHeight As Integer
-        Dim leftMargin As Integer
-        Dim topMargin As Integer
         Dim linesPerPage As Integer
 
         ' Lines are measured with the head pane's font.
         lnText = RichTextBox1.Font
-
-        leftMargin = PrintDocument1.DefaultPageSettings.Margins.Left
-        topMargin = PrintDocument1.DefaultPageSettings.Margins.Top
 
         pageHeight = PrintDocument1.DefaultPageSettings.PaperSize.Height - PrintDocument1.DefaultPageSettings.Margins.Top - PrintDocument1.DefaultPageSettings.Margins.Bottom
         ' Integer / Integer gives a Double here, and assigning it to an Integer rounds to the

@@ -427,7 +427,6 @@ Partial Public Class Form1
     Private Sub RichTextBox2_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox2.KeyUp
         If HighToolStripMenuItem.Checked Then
             Dim cursorPos As Integer = RichTextBox2.SelectionStart
-            Dim lineIndex As Integer = RichTextBox2.GetLineFromCharIndex(cursorPos)
             RichTextBox2.SelectionStart = 0
             ' Clearing the whole background to white first removes the grey from whichever line
             ' was highlighted before.
@@ -443,7 +442,6 @@ Partial Public Class Form1
     Private Sub RichTextBox2_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles RichTextBox2.MouseClick
         If HighToolStripMenuItem.Checked Then
             Dim cursorPos As Integer = RichTextBox2.SelectionStart
-            Dim lineIndex As Integer = RichTextBox2.GetLineFromCharIndex(cursorPos)
             RichTextBox2.SelectionStart = 0
             RichTextBox2.SelectionLength = RichTextBox2.Text.Length
             RichTextBox2.SelectionBackColor = System.Drawing.Color.White
@@ -480,8 +478,8 @@ Partial Public Class Form1
             RichTextBox2.SelectionColor = System.Drawing.Color.Black
         End If
         ' The status bar shows combined line and character counts for head and body code together.
-        ToolStripStatusLabel3.Text = CStr(RichTextBox1.Lines.Length + RichTextBox2.Lines.Length)
-        ToolStripStatusLabel5.Text = CStr(RichTextBox1.Text.Length + RichTextBox2.Text.Length)
+        ToolStripStatusLabel3.Text = RichTextBox1.Lines.Length + RichTextBox2.Lines.Length
+        ToolStripStatusLabel5.Text = RichTextBox1.Text.Length + RichTextBox2.Text.Length
         ' Under Mono, writing SelectedText back over itself raises TextChanged again, so the
         ' repaint does not start again from inside itself.
         If HighToolStripMenuItem.Checked And Not highlighting Then

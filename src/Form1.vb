@@ -66,7 +66,6 @@ Partial Public Class Form1
         ' restored.
         If HighToolStripMenuItem.Checked = True Then
             Dim SelectionPos As Integer = RichTextBox1.SelectionStart
-            Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
             RichTextBox1.SelectionStart = 0
             RichTextBox1.SelectionLength = RichTextBox1.Text.Length
             RichTextBox1.SelectionBackColor = System.Drawing.Color.White
@@ -87,7 +86,6 @@ Partial Public Class Form1
         'this is code to highlight the current line.
         If HighToolStripMenuItem.Checked = True Then
             Dim SelectionPos As Integer = RichTextBox1.SelectionStart
-            Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
             RichTextBox1.SelectionStart = 0
             RichTextBox1.SelectionLength = RichTextBox1.Text.Length
             RichTextBox1.SelectionBackColor = System.Drawing.Color.White
@@ -122,7 +120,7 @@ Partial Public Class Form1
         If HighToolStripMenuItem.Checked = True And Not highlighting Then
             highlighting = True
             Dim SelectionPos As Integer = RichTextBox1.SelectionStart
-            Dim column = RichTextBox1.GetLineFromCharIndex(SelectionPos)
+            Dim lineIndex = RichTextBox1.GetLineFromCharIndex(SelectionPos)
             RichTextBox1.SelectionStart = 0
             RichTextBox1.SelectionLength = RichTextBox1.Text.Length
             RichTextBox1.SelectionBackColor = System.Drawing.Color.White
@@ -131,12 +129,11 @@ Partial Public Class Form1
             RichTextBox1.SelectedText = RichTextBox1.SelectedText
 
 
-            ' column holds the line index from GetLineFromCharIndex, so it indexes Lines directly. An
-            ' empty box has no lines.
+            ' lineIndex comes from GetLineFromCharIndex, so it indexes Lines directly. An empty box
+            ' has no lines.
             Dim currentline As String = ""
-            If column < RichTextBox1.Lines.Length Then currentline = RichTextBox1.Lines(column)
+            If lineIndex < RichTextBox1.Lines.Length Then currentline = RichTextBox1.Lines(lineIndex)
             For i As Integer = 0 To currentline.Length - 1
-                Dim get_char As String = currentline.Chars(i)
                 indexlength += 1
                 ' GetFirstCharIndexOfCurrentLine depends on the current selection, which is reset
                 ' to SelectionPos at the end of each pass, so every pass starts from the same
