@@ -251,7 +251,7 @@ Partial Class Form1
     Private readSoFar As String
     Private search As String
     Private stripped As String
-    Private lenghtrich1 As Integer
-    Private lenghtrich2 As Integer
+    Private lengthRich1 As Integer
+    Private lengthRich2 As Integer
     Private highlighting As Boolean
 End Class

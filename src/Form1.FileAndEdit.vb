@@ -430,7 +430,7 @@ Partial Public Class Form1
         ElseIf Find_Text.ComboBox1.SelectedIndex = 3 Then
             findColor = System.Drawing.Color.Orange
         End If
-        lenghtrich1 = RichTextBox1.Text.Length
+        lengthRich1 = RichTextBox1.Text.Length
         RichTextBox1.Focus()
         ' Each match is selected and SelectionColor then colours that selection. The search is
         ' case-sensitive.
@@ -444,7 +444,7 @@ Partial Public Class Form1
             ' matches are found too.
             indx = RichTextBox1.Find(Find_Text.TextBox1.Text, indx + 1, RichTextBoxFinds.MatchCase)
         End While
-        lenghtrich2 = RichTextBox2.Text.Length
+        lengthRich2 = RichTextBox2.Text.Length
         RichTextBox2.Focus()
         Dim indx2 As Integer = RichTextBox2.Find(Find_Text.TextBox1.Text, RichTextBoxFinds.MatchCase)
         While indx2 >= 0

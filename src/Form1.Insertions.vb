@@ -471,9 +471,9 @@ Partial Public Class Form1
             RedoBodyCodeToolStripMenuItem.Enabled = False
         End If
         textLength = RichTextBox2.Text.Length
-        ' Typing colour goes back to black when the length differs from lenghtrich2. Under Mono,
+        ' Typing colour goes back to black when the length differs from lengthRich2. Under Mono,
         ' Redo leaves the caret where SelectionColor cannot find it until the caret is put back.
-        If textLength <> lenghtrich2 Then
+        If textLength <> lengthRich2 Then
             RichTextBox2.Select(RichTextBox2.SelectionStart, 0)
             RichTextBox2.SelectionColor = System.Drawing.Color.Black
         End If

@@ -103,9 +103,9 @@ Partial Public Class Form1
         If RichTextBox1.CanRedo = True Then RedoHeadCodeToolStripMenuItem.Enabled = True Else RedoHeadCodeToolStripMenuItem.Enabled = False
         Dim changed As Integer = RichTextBox1.Text.Length
 
-        ' Typing colour is reset only when the length differs from lenghtrich1. Under Mono, Redo
+        ' Typing colour is reset only when the length differs from lengthRich1. Under Mono, Redo
         ' leaves the caret where SelectionColor cannot find it until the caret is put back.
-        If changed <> lenghtrich1 Then
+        If changed <> lengthRich1 Then
             RichTextBox1.Select(RichTextBox1.SelectionStart, 0)
             RichTextBox1.SelectionColor = System.Drawing.Color.Black
         End If
