@@ -459,7 +459,7 @@ Partial Public Class Form1
     Private Sub ReplaceTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReplaceTextToolStripMenuItem.Click
         Replace1.ShowDialog()
     End Sub
-    Sub replace2()
+    Sub replaceText()
         ' Nothing is replaced for an empty search text, which Contains finds everywhere and Mono's
         ' Find throws on.
         If Replace1.TextBox1.Text = "" Then Exit Sub

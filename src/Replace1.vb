@@ -6,8 +6,8 @@ Public Class Replace1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' replace2() reads TextBox1 (find what) and TextBox2 (replace with) of this form.
-        My.Forms.Form1.replace2()
+        ' replaceText() reads TextBox1 (find what) and TextBox2 (replace with) of this form.
+        My.Forms.Form1.replaceText()
         Me.Close()
     End Sub
 End Class
