@@ -48,7 +48,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenWebpageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenWebpageToolStripMenuItem.Click
-        Dim IsHead As Boolean = False
         ' Both branches run the same steps. The panes' contents only decide which branch is taken,
         ' because both ask the same question.
         If RichTextBox1.Text.Length > 0 Or RichTextBox2.Text.Length > 0 Then

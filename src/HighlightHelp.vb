@@ -18,7 +18,6 @@ Public Class HighlightHelp
         RichTextBox1.WordWrap = True
         Dim font1 As New Font("arial", 14, FontStyle.Regular)
         RichTextBox1.Font = font1
-        Dim titleFont As New Font("arial black", 20, FontStyle.Bold)
         ' Assigning Text replaces the designer's blank lines, and the whole message uses the box
         ' font set above.
         RichTextBox1.Text = "While using highlight feature to highlight current line or find feature the program may leave text highlighted." _
