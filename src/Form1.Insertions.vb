@@ -192,7 +192,7 @@ Partial Public Class Form1
     Private Sub LinksToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LinksToolStripMenuItem.Click
         Insert1.ShowDialog()
     End Sub
-    Private Sub FontToolStripMenuItem_Click_1(sender As System.Object, e As System.EventArgs) Handles FontToolStripMenuItem.Click
+    Private Sub FontToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FontToolStripMenuItem.Click
         Insert2.ShowDialog()
     End Sub
 
@@ -388,7 +388,7 @@ Partial Public Class Form1
         WebBrowser1.DocumentText = RichTextBox1.Text + RichTextBox2.Text
     End Sub
 
-    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
         Dim answer As DialogResult
         answer = MessageBox.Show("Do you want to clear the html code?", "Clearing", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
         If answer = Windows.Forms.DialogResult.Yes Then
