@@ -28,8 +28,8 @@ Partial Public Class Form1
 
     Private Sub RedToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles RedToolStripMenuItem3.Click
         If RichTextBox1.Text.Contains("</head>") Then
-            Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
+            Dim LookFor As String = "</head>"
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
         End If
         color = "orange"
         Paragraphbackcolor()
@@ -46,8 +46,8 @@ Partial Public Class Form1
     End Sub
     Private Sub BlueToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles BlueToolStripMenuItem2.Click
         If RichTextBox1.Text.Contains("</head>") Then
-            Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
+            Dim LookFor As String = "</head>"
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
         End If
         color = "blue"
         Paragraphbackcolor()
@@ -55,16 +55,16 @@ Partial Public Class Form1
 
     Private Sub YellowToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles YellowToolStripMenuItem3.Click
         If RichTextBox1.Text.Contains("</head>") Then
-            Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
+            Dim LookFor As String = "</head>"
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
         End If
         color = "red"
         Paragraphbackcolor()
     End Sub
     Private Sub RedToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles RedToolStripMenuItem4.Click
         If RichTextBox1.Text.Contains("</head>") Then
-            Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
+            Dim LookFor As String = "</head>"
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
         End If
         color = "orange"
         Paragraphcolor()
@@ -81,8 +81,8 @@ Partial Public Class Form1
     End Sub
     Private Sub BlueToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles BlueToolStripMenuItem3.Click
         If RichTextBox1.Text.Contains("</head>") Then
-            Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
+            Dim LookFor As String = "</head>"
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
         End If
         color = "blue"
         Paragraphcolor()
@@ -91,8 +91,8 @@ Partial Public Class Form1
 
     Private Sub YellowToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles YellowToolStripMenuItem4.Click
         If RichTextBox1.Text.Contains("</head>") Then
-            Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
+            Dim LookFor As String = "</head>"
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
         End If
         color = "red"
         Paragraphcolor()
@@ -410,8 +410,8 @@ Partial Public Class Form1
 
     Private Sub BlueToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles BlueToolStripMenuItem1.Click
         If RichTextBox1.Text.Contains("</head>") Then
-            Dim l As String = "</head>"
-            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(l), l.Length)
+            Dim LookFor As String = "</head>"
+            RichTextBox1.Text = RichTextBox1.Text.Remove(RichTextBox1.Text.LastIndexOf(LookFor), LookFor.Length)
         End If
         color = "blue"
         bodyTextColor()
