@@ -420,6 +420,9 @@ Partial Public Class Form1
 
     Private Sub RichTextBox2_Click(sender As System.Object, e As System.EventArgs) Handles RichTextBox2.Click
         ' A click resets the typing colour, so text typed at the caret is black.
+        ' Under Mono, a second click at the same place leaves the caret where SelectionColor cannot
+        ' find it until it is selected again.
+        RichTextBox2.Select(RichTextBox2.SelectionStart, RichTextBox2.SelectionLength)
         RichTextBox2.SelectionColor = System.Drawing.Color.Black
     End Sub
 #End Region

@@ -82,6 +82,9 @@ Partial Public Class Form1
 
     Private Sub RichTextBox1_MouseClick(sender As Object, e As MouseEventArgs) Handles RichTextBox1.MouseClick
         ' Typing after a click starts in black again.
+        ' Under Mono, a second click at the same place leaves the caret where SelectionColor cannot
+        ' find it until it is selected again.
+        RichTextBox1.Select(RichTextBox1.SelectionStart, RichTextBox1.SelectionLength)
         RichTextBox1.SelectionColor = System.Drawing.Color.Black
         'this is code to highlight the current line.
         If HighToolStripMenuItem.Checked = True Then

@@ -106,6 +106,22 @@ Public Class FileAndEditTests
     End Sub
 
     <Fact>
+    Sub SecondClickAtTheSamePlaceKeepsTheProgramRunning()
+        Dim f = NewPage()
+        ' Clicked twice, slower than a double-click, right of the end of <head> and of </body>; then typed there.
+        Dim panes As RichTextBox() = {f.RichTextBox1, f.RichTextBox2}
+        For i As Integer = 0 To 1
+            Dim pane As RichTextBox = panes(i)
+            Dim at As New Point(pane.ClientSize.Width - 20, pane.GetPositionFromCharIndex(pane.Text.IndexOf(If(i = 0, "<head>", "</body>"))).Y + 3)
+            Click(pane, at)
+            Threading.Thread.Sleep(SystemInformation.DoubleClickTime + 100)
+            Click(pane, at)
+            TypeKeys(pane, "XY")
+            Assert.Contains(">XY", pane.Text)
+        Next
+    End Sub
+
+    <Fact>
     Sub CutCopyPaste()
         Dim f = NewPage()
         ' The body pane keeps an old selection while the head pane is copied from and cut.

@@ -96,6 +96,15 @@ Module Ui
         GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
     End Sub
 
+    ''' <summary>Sends c the left button's down and up at point at, as the window system does.</summary>
+    Sub Click(c As Control, at As Point)
+        Dim wndProc As Reflection.MethodInfo = c.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim where As New IntPtr(at.Y << 16 Or at.X)
+        wndProc.Invoke(c, {Message.Create(c.Handle, &H201, New IntPtr(1), where)})
+        wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, where)})
+        Application.DoEvents()
+    End Sub
+
     Private Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
     Private Declare Function XSetInputFocus Lib "libX11" (display As IntPtr, window As IntPtr, revertTo As Integer, time As IntPtr) As Integer
     Private Declare Function XCloseDisplay Lib "libX11" (display As IntPtr) As Integer
